@@ -1,0 +1,4 @@
+Partial Class fMain
+    Inherits System.Windows.Forms.Form
+
+End Class
