@@ -1,4 +1,0 @@
-Partial Class fMain
-    Inherits System.Windows.Forms.Form
-
-End Class
