@@ -177,8 +177,8 @@ Partial Public Class fMain
 
         My.Settings.currpath = My.Computer.FileSystem.GetParentPath(Application.ExecutablePath)
         If My.Settings.whtznew = True Then
-            fnew.Show()
-            fnew.BringToFront()
+            NewsForm.Show()
+            NewsForm.BringToFront()
         End If
         ExpressionBox.Height = 21
         ' Position setting 1 centres the window. Any other value restores the last saved Left and
@@ -250,7 +250,7 @@ Partial Public Class fMain
         End If
     End Sub
 
-    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnum1.Click
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Digit1Button.Click
         ss1_Click(sender, e)
         ' NewButton enabled means the last expression is finished, so the first digit starts a
         ' fresh ExpressionBox.
@@ -275,7 +275,7 @@ Partial Public Class fMain
         DisplayBox.Focus()
     End Sub
 
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnum2.Click
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Digit2Button.Click
         ss1_Click(sender, e)
         If NewButton.Enabled = True Then
             ExpressionBox.Clear()
@@ -294,7 +294,7 @@ Partial Public Class fMain
         DisplayBox.Focus()
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnum3.Click
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Digit3Button.Click
         ss1_Click(sender, e)
         If NewButton.Enabled = True Then
             ExpressionBox.Clear()
@@ -313,7 +313,7 @@ Partial Public Class fMain
         DisplayBox.Focus()
     End Sub
 
-    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnum4.Click
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Digit4Button.Click
         ss1_Click(sender, e)
         If NewButton.Enabled = True Then
             ExpressionBox.Clear()
@@ -332,7 +332,7 @@ Partial Public Class fMain
         DisplayBox.Focus()
     End Sub
 
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnum5.Click
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Digit5Button.Click
         ss1_Click(sender, e)
         If NewButton.Enabled = True Then
             ExpressionBox.Clear()
@@ -351,7 +351,7 @@ Partial Public Class fMain
         DisplayBox.Focus()
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnum6.Click
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Digit6Button.Click
         ss1_Click(sender, e)
         If NewButton.Enabled = True Then
             ExpressionBox.Clear()
@@ -369,7 +369,7 @@ Partial Public Class fMain
         DisplayBox.Focus()
     End Sub
 
-    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnum7.Click
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Digit7Button.Click
         ss1_Click(sender, e)
         If NewButton.Enabled = True Then
             ExpressionBox.Clear()
@@ -387,7 +387,7 @@ Partial Public Class fMain
         DisplayBox.Focus()
     End Sub
 
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnum8.Click
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Digit8Button.Click
         ss1_Click(sender, e)
         If NewButton.Enabled = True Then
             ExpressionBox.Clear()
@@ -405,7 +405,7 @@ Partial Public Class fMain
         DisplayBox.Focus()
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnum9.Click
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Digit9Button.Click
         ss1_Click(sender, e)
         If NewButton.Enabled = True Then
             ExpressionBox.Clear()
@@ -464,7 +464,7 @@ Partial Public Class fMain
 
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnum0.Click
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Digit0Button.Click
         ss1_Click(sender, e)
         If NewButton.Enabled = True Then
             ExpressionBox.Clear()
@@ -611,7 +611,7 @@ Partial Public Class fMain
         DisplayBox.Focus()
     End Sub
 
-    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bAC.Click
+    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearAllButton.Click
         ss2_Click(sender, e)
         HintLabel.Text = "Insert a formula to calculate"
         ' Enabling NewButton makes the next digit start a new expression.

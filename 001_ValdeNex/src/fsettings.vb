@@ -41,7 +41,7 @@ Public Class fsettings
 
         chksound.Checked = My.Settings.sound
         Chkhotkey.Checked = My.Settings.hotkey
-        lpre.Font = fMain.tans.Font
+        lpre.Font = fMain.AnswerBox.Font
     End Sub
     ''' <summary>
     ''' The borderless form is dragged by hand. The hidden x and y boxes hold the grab offset, and a
@@ -151,9 +151,9 @@ Public Class fsettings
         My.Settings.Save()
 
         If rbdefault.Checked Then
-            fMain.tans.Font = fMain.tfont.Font
+            fMain.AnswerBox.Font = fMain.tfont.Font
         Else
-            fMain.tans.Font = lpre.Font
+            fMain.AnswerBox.Font = lpre.Font
         End If
         If chktop.Checked Then
             fMain.TopMost = True
