@@ -42,8 +42,10 @@ Partial Public Class fMain
                 End If
             End If
         End If
-        ' This is disabled so the pending function is applied only once.
-        btring.Enabled = False
+        ' The pending functions are disabled so each is applied only once.
+        CosFunctionButton.Enabled = False
+        bsinx.Enabled = False
+        btanx.Enabled = False
     End Sub
 
     Private Sub bcos_Click(sender As Object, e As EventArgs) Handles CosFunctionButton.Click
