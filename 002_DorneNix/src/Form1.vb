@@ -8,7 +8,7 @@ Public Class Form1
         Try
             ' Shell throws if Calculator.exe is absent from the launcher's folder, triggering the
             ' message below.
-            Shell(cal & "\Calculator.exe", AppWinStyle.NormalFocus)
+            Shell(My.Computer.FileSystem.CombinePath(cal, "Calculator.exe"), AppWinStyle.NormalFocus)
         Catch ex As Exception
             MsgBox("Alrotro Calculator is missing or not installed.", MsgBoxStyle.Critical, "Alrotro Calculator launcher")
         End Try
