@@ -63,7 +63,7 @@ Public Class NewsForm
     End Sub
 
     Private Sub bhelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bhelp.Click
-        Shell(My.Settings.currpath & "\help.exe")
+        Shell(My.Settings.currpath & "\Help.exe")
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
