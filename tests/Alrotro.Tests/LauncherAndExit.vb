@@ -10,14 +10,11 @@ Public Class LauncherAndExit
     <Fact>
     Public Sub Launch_WritesStartAndStartsTheCalculatorBesideIt()
         Dim folder = Programs.NewFolder()
-        Programs.EndAll(CalculatorExe)
+        Dim before = Programs.Windows("ValdeNex")
         Dim launcher = Programs.Start(LauncherExe, folder)
         Assert.True(launcher.WaitForExit(20000))
         Assert.Equal("start", Programs.Marker(folder, "cal.sni"))
-        Dim until As Date = Now.AddSeconds(20)
-        Do While Programs.WindowNamed("ValdeNex") = ""
-            Assert.True(Now < until, "the calculator did not start")
-        Loop
+        Assert.NotEqual("", Programs.NewWindow("ValdeNex", before))
         Assert.NotEmpty(Programs.Running(CalculatorExe))
         Programs.EndAll(CalculatorExe)
     End Sub
@@ -29,29 +26,35 @@ Public Class LauncherAndExit
             IO.File.Copy(part, IO.Path.Combine(folder, IO.Path.GetFileName(part)))
         Next
         Dim launcher = Programs.Start(IO.Path.Combine(folder, "DorneNix.exe"), folder)
-        Dim box = Programs.WindowNamed("Alrotro Calculator launcher")
+        Dim box = Programs.NewWindow("Alrotro Calculator launcher", {})
         Assert.NotEqual("", box)
         Assert.Equal("start", Programs.Marker(folder, "cal.sni"))
         Programs.Xdotool("key --window " & box & " Return")
         Assert.True(launcher.WaitForExit(20000))
     End Sub
 
+    ''' <summary>Starts the calculator in a new folder and returns its process and its window.</summary>
+    Private Shared Function StartCalculator(ByRef window As String) As Process
+        Dim before = Programs.Windows("ValdeNex")
+        Dim main = Programs.Start(CalculatorExe, Programs.NewFolder())
+        window = Programs.NewWindow("ValdeNex", before)
+        Return main
+    End Function
+
     <Fact>
     Public Sub Off_WritesTheStatusAndEndsTheCalculator()
-        Dim folder = Programs.NewFolder()
-        Dim main = Programs.Start(CalculatorExe, folder)
-        Dim window = Programs.WindowNamed("ValdeNex")
+        Dim window As String = ""
+        Dim main = StartCalculator(window)
         Dim scale = Integer.Parse(Programs.Xdotool("getwindowgeometry --shell " & window).Split(ChrW(10)).First(Function(l) l.StartsWith("WIDTH=")).Substring(6)) / 246
         Programs.Xdotool(String.Format("mousemove --window {0} {1} {2} click 1", window, CInt(136 * scale), CInt(13 * scale)))
         Assert.True(main.WaitForExit(20000))
-        Assert.Equal("1", Programs.Marker(folder, "status.sni"))
+        Assert.Equal("1", Programs.Marker(main.StartInfo.WorkingDirectory, "status.sni"))
     End Sub
 
     <Fact>
     Public Sub ExitItem_EndsTheCalculator()
-        Dim folder = Programs.NewFolder()
-        Dim main = Programs.Start(CalculatorExe, folder)
-        Dim window = Programs.WindowNamed("ValdeNex")
+        Dim window As String = ""
+        Dim main = StartCalculator(window)
         Programs.Xdotool("mousemove --window " & window & " 150 30 click 3")
         Threading.Thread.Sleep(1000)
         Programs.Xdotool("key Up Return")

@@ -38,12 +38,17 @@ Friend Module Programs
         Return output.Trim()
     End Function
 
-    ''' <summary>Waits up to 20 seconds for a shown window with this exact name.</summary>
-    Public Function WindowNamed(ByVal name As String) As String
+    ''' <summary>The shown top-level windows with this exact name.</summary>
+    Public Function Windows(ByVal name As String) As String()
+        Return Xdotool("search --onlyvisible --maxdepth 1 --name ""^" & name & "$""").Split({ChrW(10)}, StringSplitOptions.RemoveEmptyEntries)
+    End Function
+
+    ''' <summary>Waits up to 20 seconds for a shown window with this name that was not there before.</summary>
+    Public Function NewWindow(ByVal name As String, ByVal before As String()) As String
         Dim until As Date = Now.AddSeconds(20)
         Do
-            Dim found = Xdotool("search --onlyvisible --maxdepth 1 --name ""^" & name & "$""")
-            If found <> "" Then Return found.Split(ChrW(10))(0)
+            Dim found = Windows(name).Except(before).FirstOrDefault()
+            If found IsNot Nothing Then Return found
             Threading.Thread.Sleep(200)
         Loop While Now < until
         Return ""
