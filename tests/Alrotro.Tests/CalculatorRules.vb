@@ -5,20 +5,15 @@ Public Class CalculatorRules
 
     Private Shared ReadOnly Settings As ValdeNex.My.MySettings = ValdeNex.My.MySettings.Default
 
-    Private Shared Function Answer(ByVal main As fMain, ByVal formula As String) As String
-        Ui.Type(main.DisplayBox, formula)
-        Return main.AnswerBox.Text
-    End Function
-
     <Fact>
     Public Sub Operands_AreGroupedByTheOperatorBeforeThem()
         Ui.Run(Sub()
                    Dim main = Ui.Calculator()
-                   Assert.Equal("20", Answer(main, "2+3*4="))
-                   Assert.Equal("5", Answer(main, "8-2-1="))
-                   Assert.Equal("10", Answer(main, "100/2/5="))
-                   Assert.Equal("7", Answer(main, "7="))
-                   Assert.Equal("3", Answer(main, "3+="))
+                   Assert.Equal("20", Ui.Answer(main, "2+3*4="))
+                   Assert.Equal("5", Ui.Answer(main, "8-2-1="))
+                   Assert.Equal("10", Ui.Answer(main, "100/2/5="))
+                   Assert.Equal("7", Ui.Answer(main, "7="))
+                   Assert.Equal("3", Ui.Answer(main, "3+="))
                    Assert.Equal("3=", main.Controls("ExpressionBox").Text)
                End Sub)
     End Sub
@@ -44,7 +39,7 @@ Public Class CalculatorRules
                    Dim main = Ui.Calculator()
                    Ui.Type(main.DisplayBox, ".5.5")
                    Assert.Equal("0.55", main.DisplayBox.Text)
-                   Assert.Equal("1.05", Answer(main, "+.5="))
+                   Assert.Equal("1.05", Ui.Answer(main, "+.5="))
                End Sub)
     End Sub
 
@@ -66,12 +61,12 @@ Public Class CalculatorRules
                    Dim main = Ui.Calculator()
                    main.DegreeRadio.Checked = True
                    Ui.Press(main.DisplayBox, Keys.Insert)
-                   Assert.Equal("1.5", Answer(main, "30+1="))
+                   Assert.Equal("1.5", Ui.Answer(main, "30+1="))
                    main.rbr.Checked = True
                    Ui.Press(main.DisplayBox, Keys.Home)
-                   Assert.Equal(CStr(Math.Cos(2)), Answer(main, "2="))
+                   Assert.Equal(CStr(Math.Cos(2)), Ui.Answer(main, "2="))
                    Ui.Press(main.DisplayBox, Keys.PageUp)
-                   Assert.Equal("3", Answer(main, "0+3="))
+                   Assert.Equal("3", Ui.Answer(main, "0+3="))
                End Sub)
     End Sub
 
@@ -81,11 +76,11 @@ Public Class CalculatorRules
                    Dim main = Ui.Calculator()
                    main.NaturalRadio.Checked = True
                    Ui.Press(main.DisplayBox, Keys.PageDown)
-                   Assert.Equal(CStr(Math.Log(100)), Answer(main, "100="))
+                   Assert.Equal(CStr(Math.Log(100)), Ui.Answer(main, "100="))
                    Assert.StartsWith("log100", main.Controls("ExpressionBox").Text)
                    main.rb10.Checked = True
                    Ui.Press(main.DisplayBox, Keys.PageDown)
-                   Assert.Equal("2", Answer(main, "100="))
+                   Assert.Equal("2", Ui.Answer(main, "100="))
                End Sub)
     End Sub
 
@@ -93,8 +88,7 @@ Public Class CalculatorRules
     Public Sub MemoryKeys_FinishThePendingFormulaFirst()
         Ui.Run(Sub()
                    Dim main = Ui.Calculator()
-                   Ui.Type(main.DisplayBox, "2+3z")
-                   Assert.Equal("5", main.AnswerBox.Text)
+                   Assert.Equal("5", Ui.Answer(main, "2+3z"))
                    Assert.Equal("5", main.MemoryBox.Text)
                    Ui.Type(main.DisplayBox, "9c")
                    Assert.Equal("9", main.DisplayBox.Text)

@@ -58,6 +58,12 @@ Friend Module Ui
         Return main
     End Function
 
+    ''' <summary>Types a formula on the main window and returns what AnswerBox then shows.</summary>
+    Public Function Answer(ByVal main As ValdeNex.fMain, ByVal formula As String) As String
+        Type(main.DisplayBox, formula)
+        Return main.AnswerBox.Text
+    End Function
+
     ''' <summary>Lets the message loop run, so timers tick.</summary>
     Public Sub Pump(ByVal milliseconds As Integer)
         Dim until As Date = Now.AddMilliseconds(milliseconds)
