@@ -12,6 +12,9 @@ Public Class fsettings
         ' window allows up to 1066.
         nmleft.Maximum = My.Computer.Screen.WorkingArea.Width - fMain.Width 'set bounds
         nmtop.Maximum = My.Computer.Screen.WorkingArea.Height - fMain.Height
+        ' Show the saved left and top, kept within those bounds, so saving keeps them.
+        nmleft.Value = Math.Min(Math.Max(My.Settings.left, nmleft.Minimum), nmleft.Maximum)
+        nmtop.Value = Math.Min(Math.Max(My.Settings.top, nmtop.Minimum), nmtop.Maximum)
 
         ' 1 is centre, 2 is last position, and any other value counts as custom.
         If My.Settings.position = 1 Then

@@ -211,6 +211,8 @@ Public Class CalculatorJobs
                                 Sub(dialog)
                                     Dim s = DirectCast(dialog, fsettings)
                                     Assert.True(s.rbcustom.Checked)
+                                    Assert.Equal(10D, s.nmleft.Value)
+                                    Assert.Equal(20D, s.nmtop.Value)
                                     s.chksound.Checked = False
                                     Ui.StartsHelp(Sub() Ui.Press(s.bsave, Keys.F1))
                                     Assert.Equal("calhhset", Clipboard.GetText())
