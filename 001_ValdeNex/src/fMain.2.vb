@@ -22,7 +22,7 @@ Partial Public Class fMain
             Button21_Click(sender, e)
         End If
         If e.KeyCode = Keys.Back Then
-            If bequal.Enabled = True Then
+            If bbackspaca.Enabled = True Then
                 Button1_Click_1(sender, e)
             End If
         End If
