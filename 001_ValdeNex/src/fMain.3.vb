@@ -222,7 +222,9 @@ Partial Public Class fMain
         bext_Click(sender, e)
 
         ' NewButton enabled marks that a result is on screen. The function and memory handlers
-        ' then clear ExpressionBox before starting a new formula.
+        ' then clear ExpressionBox before starting a new formula. new_ keeps the state from before
+        ' this press for the lone operand below.
+        Dim new_ As Boolean = NewButton.Enabled
         NewButton.Enabled = True
 
         ' Only one function may be pending at a time. The X buttons are disabled and the starter
@@ -255,7 +257,7 @@ Partial Public Class fMain
             If ExpressionBox.Text <> "" Then
                 bequal.Enabled = False
             End If
-            If NewButton.Enabled = False Then
+            If new_ = False Then
                 ExpressionBox.Text = ExpressionBox.Text & "="
             End If
         Else
