@@ -44,9 +44,11 @@ Partial Public Class fMain
     End Sub
 
     ''' <summary>
-    ''' End stops the process at once, without raising form closing events such as fMain_FormClosed.
+    ''' End stops the process at once, without raising form closing events such as fMain_FormClosed,
+    ''' so the tray icon is hidden here first.
     ''' </summary>
     Private Sub HelpDeskToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpDeskToolStripMenuItem.Click
+        NotifyIcon1.Visible = False
         End
     End Sub
 
