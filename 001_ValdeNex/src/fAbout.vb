@@ -22,6 +22,7 @@ Public Class fAbout
 
         ico = Icon.ExtractAssociatedIcon(Application.ExecutablePath)
         picon.BackgroundImage = ico.ToBitmap
+        ico.Dispose()
 
         ldescr.Text = My.Application.Info.Description
         lpname.Text = ": " & My.Application.Info.Title
