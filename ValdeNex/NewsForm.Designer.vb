@@ -26,17 +26,17 @@ Partial Class NewsForm
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(NewsForm))
         Me.bhelp = New System.Windows.Forms.Button()
         Me.bsave = New System.Windows.Forms.Button()
-        Me.CheckBox1 = New System.Windows.Forms.CheckBox()
+        Me.chkshow = New System.Windows.Forms.CheckBox()
         Me.TestButton = New System.Windows.Forms.Button()
         Me.OffsetXBox = New System.Windows.Forms.TextBox()
         Me.OffsetYBox = New System.Windows.Forms.TextBox()
         Me.ltopic = New System.Windows.Forms.Label()
         Me.NewsBrowser = New System.Windows.Forms.WebBrowser()
         Me.RightClickMenu = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.ToolStripMenuItem5 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem6 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HelpDeskToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.bshow = New System.Windows.Forms.Button()
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.RightClickMenu.SuspendLayout()
@@ -68,22 +68,22 @@ Partial Class NewsForm
         Me.ToolTip1.SetToolTip(Me.bsave, "Accept")
         Me.bsave.UseVisualStyleBackColor = True
         '
-        'CheckBox1
+        'chkshow
         '
-        Me.CheckBox1.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.CheckBox1.AutoSize = True
-        Me.CheckBox1.BackColor = System.Drawing.Color.Transparent
-        Me.CheckBox1.Checked = True
-        Me.CheckBox1.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.CheckBox1.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.CheckBox1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CheckBox1.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
-        Me.CheckBox1.Location = New System.Drawing.Point(6, 423)
-        Me.CheckBox1.Name = "CheckBox1"
-        Me.CheckBox1.Size = New System.Drawing.Size(239, 19)
-        Me.CheckBox1.TabIndex = 172
-        Me.CheckBox1.Text = "Show this note, when calculator starts..."
-        Me.CheckBox1.UseVisualStyleBackColor = False
+        Me.chkshow.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.chkshow.AutoSize = True
+        Me.chkshow.BackColor = System.Drawing.Color.Transparent
+        Me.chkshow.Checked = True
+        Me.chkshow.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.chkshow.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.chkshow.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.chkshow.ForeColor = System.Drawing.SystemColors.ActiveCaptionText
+        Me.chkshow.Location = New System.Drawing.Point(6, 423)
+        Me.chkshow.Name = "chkshow"
+        Me.chkshow.Size = New System.Drawing.Size(239, 19)
+        Me.chkshow.TabIndex = 172
+        Me.chkshow.Text = "Show this note, when calculator starts..."
+        Me.chkshow.UseVisualStyleBackColor = False
         '
         'TestButton
         '
@@ -135,48 +135,48 @@ Partial Class NewsForm
         'RightClickMenu
         '
         Me.RightClickMenu.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
-        Me.RightClickMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem5, Me.ToolStripMenuItem6, Me.ToolStripSeparator1})
+        Me.RightClickMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutToolStripMenuItem, Me.HelpDeskToolStripMenuItem, Me.ToolStripSeparator1})
         Me.RightClickMenu.Name = "RightClickMenu"
         Me.RightClickMenu.ShowImageMargin = False
         Me.RightClickMenu.Size = New System.Drawing.Size(134, 54)
         '
-        'ToolStripMenuItem5
+        'AboutToolStripMenuItem
         '
-        Me.ToolStripMenuItem5.Name = "ToolStripMenuItem5"
-        Me.ToolStripMenuItem5.ShortcutKeys = System.Windows.Forms.Keys.F2
-        Me.ToolStripMenuItem5.Size = New System.Drawing.Size(133, 22)
-        Me.ToolStripMenuItem5.Text = "About..."
+        Me.AboutToolStripMenuItem.Name = "AboutToolStripMenuItem"
+        Me.AboutToolStripMenuItem.ShortcutKeys = System.Windows.Forms.Keys.F2
+        Me.AboutToolStripMenuItem.Size = New System.Drawing.Size(133, 22)
+        Me.AboutToolStripMenuItem.Text = "About..."
         '
-        'ToolStripMenuItem6
+        'HelpDeskToolStripMenuItem
         '
-        Me.ToolStripMenuItem6.Name = "ToolStripMenuItem6"
-        Me.ToolStripMenuItem6.ShortcutKeys = System.Windows.Forms.Keys.F1
-        Me.ToolStripMenuItem6.Size = New System.Drawing.Size(133, 22)
-        Me.ToolStripMenuItem6.Text = "Help Dek..."
+        Me.HelpDeskToolStripMenuItem.Name = "HelpDeskToolStripMenuItem"
+        Me.HelpDeskToolStripMenuItem.ShortcutKeys = System.Windows.Forms.Keys.F1
+        Me.HelpDeskToolStripMenuItem.Size = New System.Drawing.Size(133, 22)
+        Me.HelpDeskToolStripMenuItem.Text = "Help Dek..."
         '
         'ToolStripSeparator1
         '
         Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
         Me.ToolStripSeparator1.Size = New System.Drawing.Size(130, 6)
         '
-        'Button1
+        'bshow
         '
-        Me.Button1.Anchor = System.Windows.Forms.AnchorStyles.Bottom
-        Me.Button1.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.Button1.Location = New System.Drawing.Point(404, 5)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(62, 23)
-        Me.Button1.TabIndex = 179
-        Me.Button1.Text = "Show"
-        Me.ToolTip1.SetToolTip(Me.Button1, "Show, Hide Note")
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.bshow.Anchor = System.Windows.Forms.AnchorStyles.Bottom
+        Me.bshow.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.bshow.Location = New System.Drawing.Point(404, 5)
+        Me.bshow.Name = "bshow"
+        Me.bshow.Size = New System.Drawing.Size(62, 23)
+        Me.bshow.TabIndex = 179
+        Me.bshow.Text = "Show"
+        Me.ToolTip1.SetToolTip(Me.bshow, "Show, Hide Note")
+        Me.bshow.UseVisualStyleBackColor = True
         '
         'Panel1
         '
         Me.Panel1.Anchor = System.Windows.Forms.AnchorStyles.Bottom
         Me.Panel1.BackgroundImage = Global.ValdeNex.My.Resources.Resources.back_set_copy
         Me.Panel1.Controls.Add(Me.ltopic)
-        Me.Panel1.Controls.Add(Me.Button1)
+        Me.Panel1.Controls.Add(Me.bshow)
         Me.Panel1.Location = New System.Drawing.Point(-2, 448)
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New System.Drawing.Size(472, 38)
@@ -198,7 +198,7 @@ Partial Class NewsForm
         Me.Controls.Add(Me.bhelp)
         Me.Controls.Add(Me.OffsetYBox)
         Me.Controls.Add(Me.bsave)
-        Me.Controls.Add(Me.CheckBox1)
+        Me.Controls.Add(Me.chkshow)
         Me.Controls.Add(Me.NewsBrowser)
         Me.Controls.Add(Me.Panel1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
@@ -216,17 +216,17 @@ Partial Class NewsForm
     End Sub
     Friend WithEvents bhelp As System.Windows.Forms.Button
     Friend WithEvents bsave As System.Windows.Forms.Button
-    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkshow As System.Windows.Forms.CheckBox
     Friend WithEvents TestButton As System.Windows.Forms.Button
     Friend WithEvents OffsetXBox As System.Windows.Forms.TextBox
     Friend WithEvents OffsetYBox As System.Windows.Forms.TextBox
     Friend WithEvents ltopic As System.Windows.Forms.Label
     Friend WithEvents NewsBrowser As System.Windows.Forms.WebBrowser
     Friend WithEvents RightClickMenu As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpDeskToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents bshow As System.Windows.Forms.Button
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
 End Class

@@ -38,7 +38,7 @@ Public Class NewsForm
 
     Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
-        If CheckBox1.Checked = True Then
+        If chkshow.Checked = True Then
             My.Settings.whtznew = False
             My.Settings.Save()
         End If
@@ -49,16 +49,16 @@ Public Class NewsForm
     Private Sub bsave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles bsave.Click
 
         ' Saved either way, so unchecking turns the note off at startup.
-        My.Settings.whtznew = CheckBox1.Checked
+        My.Settings.whtznew = chkshow.Checked
         My.Settings.Save()
         Me.Close()
     End Sub
 
-    Private Sub ToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem5.Click
+    Private Sub ToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
         fMain.ToolStripMenuItem5_Click(sender, e)
     End Sub
 
-    Private Sub ToolStripMenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem6.Click
+    Private Sub ToolStripMenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpDeskToolStripMenuItem.Click
         Shell(My.Settings.currpath & "\Help.exe")
     End Sub
 
@@ -66,7 +66,7 @@ Public Class NewsForm
         Shell(My.Settings.currpath & "\Help.exe")
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bshow.Click
         ' A height of 35 is the collapsed state that Load sets.
         If Me.Height <= 35 Then
             Me.Height = 485
@@ -74,14 +74,14 @@ Public Class NewsForm
             ' (115 + 485) = 480.
             Me.Top = My.Computer.Screen.Bounds.Height - (115 + Me.Height)
             NewsBrowser.Show()
-            Button1.Text = "Hide"
+            bshow.Text = "Hide"
         Else
             Me.Height = 35
             Me.Top = My.Computer.Screen.Bounds.Height - 150
             ' Collapsing snaps back to the corner, so any dragged position is lost.
             Me.Left = My.Computer.Screen.Bounds.Width - (50 + Me.Width)
             NewsBrowser.Hide()
-            Button1.Text = "Show"
+            bshow.Text = "Show"
         End If
     End Sub
 

@@ -44,7 +44,7 @@ Partial Class fAbout
         Me.y = New System.Windows.Forms.TextBox
         Me.x = New System.Windows.Forms.TextBox
         Me.Label1 = New System.Windows.Forms.Label
-        Me.Button2 = New System.Windows.Forms.Button
+        Me.bok = New System.Windows.Forms.Button
         Me.bclose = New System.Windows.Forms.Button
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         CType(Me.picon, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -257,18 +257,18 @@ Partial Class fAbout
         Me.Label1.TabIndex = 202
         Me.Label1.Text = "About"
         '
-        'Button2
+        'bok
         '
-        Me.Button2.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Button2.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.Button2.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.Button2.Location = New System.Drawing.Point(332, 219)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(75, 23)
-        Me.Button2.TabIndex = 200
-        Me.Button2.Text = "OK"
-        Me.ToolTip1.SetToolTip(Me.Button2, "Accept")
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.bok.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.bok.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.bok.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.bok.Location = New System.Drawing.Point(332, 219)
+        Me.bok.Name = "bok"
+        Me.bok.Size = New System.Drawing.Size(75, 23)
+        Me.bok.TabIndex = 200
+        Me.bok.Text = "OK"
+        Me.ToolTip1.SetToolTip(Me.bok, "Accept")
+        Me.bok.UseVisualStyleBackColor = True
         '
         'bclose
         '
@@ -286,12 +286,12 @@ Partial Class fAbout
         '
         'fAbout
         '
-        Me.AcceptButton = Me.Button2
+        Me.AcceptButton = Me.bok
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackgroundImage = My.Resources.Resources.back_set_copy
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
-        Me.CancelButton = Me.Button2
+        Me.CancelButton = Me.bok
         Me.ClientSize = New System.Drawing.Size(413, 248)
         Me.ControlBox = False
         Me.Controls.Add(Me.ldescr)
@@ -313,7 +313,7 @@ Partial Class fAbout
         Me.Controls.Add(Me.y)
         Me.Controls.Add(Me.x)
         Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.Button2)
+        Me.Controls.Add(Me.bok)
         Me.Controls.Add(Me.bclose)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
@@ -347,7 +347,7 @@ Partial Class fAbout
     Friend WithEvents y As System.Windows.Forms.TextBox
     Friend WithEvents x As System.Windows.Forms.TextBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents bok As System.Windows.Forms.Button
     Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
     Friend WithEvents bclose As System.Windows.Forms.Button
 End Class

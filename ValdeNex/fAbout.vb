@@ -1,9 +1,9 @@
 Public Class fAbout
 
     ''' <summary>
-    ''' Button2 is both AcceptButton and CancelButton, so Enter and Esc also close the form.
+    ''' The OK button, bok, is both AcceptButton and CancelButton, so Enter and Esc also close the form.
     ''' </summary>
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bok.Click
         Me.Close()
     End Sub
    

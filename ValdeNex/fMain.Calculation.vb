@@ -473,12 +473,12 @@ Partial Public Class fMain
     End Sub
 
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bbackspaca.Click
+    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bbackspace.Click
         ss2_Click(sender, e)
         ' With no digits on the display there is nothing to delete, and no operand to apply an
         ' operator to.
         If DisplayBox.TextLength < 1 Then
-            bbackspaca.Enabled = False
+            bbackspace.Enabled = False
             PlusButton.Enabled = False
             MinusButton.Enabled = False
             MultiplyButton.Enabled = False

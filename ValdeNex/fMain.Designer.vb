@@ -33,8 +33,8 @@ Partial Class fMain
         Me.KeyLabel = New System.Windows.Forms.Label()
         Me.bOff = New System.Windows.Forms.Button()
         Me.bset = New System.Windows.Forms.Button()
-        Me.Button24 = New System.Windows.Forms.Button()
-        Me.Button25 = New System.Windows.Forms.Button()
+        Me.bminimize = New System.Windows.Forms.Button()
+        Me.btray = New System.Windows.Forms.Button()
         Me.HintLabel = New System.Windows.Forms.Label()
         Me.ExpressionBox = New System.Windows.Forms.TextBox()
         Me.DisplayBox = New System.Windows.Forms.TextBox()
@@ -49,7 +49,7 @@ Partial Class fMain
         Me.Digit8Button = New System.Windows.Forms.Button()
         Me.Digit9Button = New System.Windows.Forms.Button()
         Me.DivideButton = New System.Windows.Forms.Button()
-        Me.bbackspaca = New System.Windows.Forms.Button()
+        Me.bbackspace = New System.Windows.Forms.Button()
         Me.Digit4Button = New System.Windows.Forms.Button()
         Me.Digit5Button = New System.Windows.Forms.Button()
         Me.Digit6Button = New System.Windows.Forms.Button()
@@ -131,15 +131,15 @@ Partial Class fMain
         Me.tfont = New System.Windows.Forms.TextBox()
         Me.NotifyIcon1 = New System.Windows.Forms.NotifyIcon(Me.components)
         Me.rightclkmenu = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ShowToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.NewCalculationToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
-        Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem4 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem5 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem6 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.SettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MinimizeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpDeskToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.tstart = New System.Windows.Forms.Timer(Me.components)
         Me.MemoryTimer = New System.Windows.Forms.Timer(Me.components)
         Me.tmrtray = New System.Windows.Forms.Timer(Me.components)
@@ -196,27 +196,27 @@ Partial Class fMain
         Me.ToolTip1.SetToolTip(Me.bset, "Settings")
         Me.bset.UseVisualStyleBackColor = True
         '
-        'Button24
+        'bminimize
         '
-        Me.Button24.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.Button24.Location = New System.Drawing.Point(200, 3)
-        Me.Button24.Name = "Button24"
-        Me.Button24.Size = New System.Drawing.Size(20, 20)
-        Me.Button24.TabIndex = 4
-        Me.Button24.Text = "-"
-        Me.ToolTip1.SetToolTip(Me.Button24, "Minimize")
-        Me.Button24.UseVisualStyleBackColor = True
+        Me.bminimize.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.bminimize.Location = New System.Drawing.Point(200, 3)
+        Me.bminimize.Name = "bminimize"
+        Me.bminimize.Size = New System.Drawing.Size(20, 20)
+        Me.bminimize.TabIndex = 4
+        Me.bminimize.Text = "-"
+        Me.ToolTip1.SetToolTip(Me.bminimize, "Minimize")
+        Me.bminimize.UseVisualStyleBackColor = True
         '
-        'Button25
+        'btray
         '
-        Me.Button25.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.Button25.Location = New System.Drawing.Point(222, 3)
-        Me.Button25.Name = "Button25"
-        Me.Button25.Size = New System.Drawing.Size(20, 20)
-        Me.Button25.TabIndex = 5
-        Me.Button25.Text = "X"
-        Me.ToolTip1.SetToolTip(Me.Button25, "Hide to the tray")
-        Me.Button25.UseVisualStyleBackColor = True
+        Me.btray.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btray.Location = New System.Drawing.Point(222, 3)
+        Me.btray.Name = "btray"
+        Me.btray.Size = New System.Drawing.Size(20, 20)
+        Me.btray.TabIndex = 5
+        Me.btray.Text = "X"
+        Me.ToolTip1.SetToolTip(Me.btray, "Hide to the tray")
+        Me.btray.UseVisualStyleBackColor = True
         '
         'HintLabel
         '
@@ -376,18 +376,18 @@ Partial Class fMain
         Me.DivideButton.Text = "/"
         Me.DivideButton.UseVisualStyleBackColor = True
         '
-        'bbackspaca
+        'bbackspace
         '
-        Me.bbackspaca.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.bbackspaca.Enabled = False
-        Me.bbackspaca.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.bbackspaca.Location = New System.Drawing.Point(190, 154)
-        Me.bbackspaca.Name = "bbackspaca"
-        Me.bbackspaca.Size = New System.Drawing.Size(44, 28)
-        Me.bbackspaca.TabIndex = 20
-        Me.bbackspaca.Text = "←"
-        Me.ToolTip1.SetToolTip(Me.bbackspaca, "Backspace")
-        Me.bbackspaca.UseVisualStyleBackColor = True
+        Me.bbackspace.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.bbackspace.Enabled = False
+        Me.bbackspace.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.bbackspace.Location = New System.Drawing.Point(190, 154)
+        Me.bbackspace.Name = "bbackspace"
+        Me.bbackspace.Size = New System.Drawing.Size(44, 28)
+        Me.bbackspace.TabIndex = 20
+        Me.bbackspace.Text = "←"
+        Me.ToolTip1.SetToolTip(Me.bbackspace, "Backspace")
+        Me.bbackspace.UseVisualStyleBackColor = True
         '
         'Digit4Button
         '
@@ -1163,63 +1163,63 @@ Partial Class fMain
         Me.NotifyIcon1.Text = "ValdeNex"
         Me.NotifyIcon1.Visible = True
         '
-        'ToolStripMenuItem1
+        'ShowToolStripMenuItem
         '
-        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(152, 22)
-        Me.ToolStripMenuItem1.Text = "Show"
+        Me.ShowToolStripMenuItem.Name = "ShowToolStripMenuItem"
+        Me.ShowToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.ShowToolStripMenuItem.Text = "Show"
         '
-        'ToolStripMenuItem2
+        'NewCalculationToolStripMenuItem
         '
-        Me.ToolStripMenuItem2.Name = "ToolStripMenuItem2"
-        Me.ToolStripMenuItem2.Size = New System.Drawing.Size(152, 22)
-        Me.ToolStripMenuItem2.Text = "New calculation"
+        Me.NewCalculationToolStripMenuItem.Name = "NewCalculationToolStripMenuItem"
+        Me.NewCalculationToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.NewCalculationToolStripMenuItem.Text = "New calculation"
         '
         'ToolStripSeparator1
         '
         Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
         Me.ToolStripSeparator1.Size = New System.Drawing.Size(149, 6)
         '
-        'ToolStripMenuItem3
+        'SettingsToolStripMenuItem
         '
-        Me.ToolStripMenuItem3.Name = "ToolStripMenuItem3"
-        Me.ToolStripMenuItem3.Size = New System.Drawing.Size(152, 22)
-        Me.ToolStripMenuItem3.Text = "Settings..."
+        Me.SettingsToolStripMenuItem.Name = "SettingsToolStripMenuItem"
+        Me.SettingsToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.SettingsToolStripMenuItem.Text = "Settings..."
         '
-        'ToolStripMenuItem4
+        'MinimizeToolStripMenuItem
         '
-        Me.ToolStripMenuItem4.Name = "ToolStripMenuItem4"
-        Me.ToolStripMenuItem4.Size = New System.Drawing.Size(152, 22)
-        Me.ToolStripMenuItem4.Text = "Minimize"
+        Me.MinimizeToolStripMenuItem.Name = "MinimizeToolStripMenuItem"
+        Me.MinimizeToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.MinimizeToolStripMenuItem.Text = "Minimize"
         '
-        'ToolStripMenuItem5
+        'AboutToolStripMenuItem
         '
-        Me.ToolStripMenuItem5.Name = "ToolStripMenuItem5"
-        Me.ToolStripMenuItem5.ShortcutKeys = System.Windows.Forms.Keys.F2
-        Me.ToolStripMenuItem5.Size = New System.Drawing.Size(152, 22)
-        Me.ToolStripMenuItem5.Text = "About..."
+        Me.AboutToolStripMenuItem.Name = "AboutToolStripMenuItem"
+        Me.AboutToolStripMenuItem.ShortcutKeys = System.Windows.Forms.Keys.F2
+        Me.AboutToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.AboutToolStripMenuItem.Text = "About..."
         '
-        'ToolStripMenuItem6
+        'HelpDeskToolStripMenuItem
         '
-        Me.ToolStripMenuItem6.Name = "ToolStripMenuItem6"
-        Me.ToolStripMenuItem6.ShortcutKeys = System.Windows.Forms.Keys.F1
-        Me.ToolStripMenuItem6.Size = New System.Drawing.Size(152, 22)
-        Me.ToolStripMenuItem6.Text = "Help Desk..."
+        Me.HelpDeskToolStripMenuItem.Name = "HelpDeskToolStripMenuItem"
+        Me.HelpDeskToolStripMenuItem.ShortcutKeys = System.Windows.Forms.Keys.F1
+        Me.HelpDeskToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.HelpDeskToolStripMenuItem.Text = "Help Desk..."
         '
         'ToolStripSeparator2
         '
         Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
         Me.ToolStripSeparator2.Size = New System.Drawing.Size(149, 6)
         '
-        'HelpDeskToolStripMenuItem
+        'ExitToolStripMenuItem
         '
-        Me.HelpDeskToolStripMenuItem.Name = "HelpDeskToolStripMenuItem"
-        Me.HelpDeskToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
-        Me.HelpDeskToolStripMenuItem.Text = "Exit"
+        Me.ExitToolStripMenuItem.Name = "ExitToolStripMenuItem"
+        Me.ExitToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.ExitToolStripMenuItem.Text = "Exit"
         '
         'rightclkmenu
         '
-        Me.rightclkmenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem1, Me.ToolStripMenuItem2, Me.ToolStripSeparator1, Me.ToolStripMenuItem3, Me.ToolStripMenuItem4, Me.ToolStripMenuItem5, Me.ToolStripMenuItem6, Me.ToolStripSeparator2, Me.HelpDeskToolStripMenuItem})
+        Me.rightclkmenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ShowToolStripMenuItem, Me.NewCalculationToolStripMenuItem, Me.ToolStripSeparator1, Me.SettingsToolStripMenuItem, Me.MinimizeToolStripMenuItem, Me.AboutToolStripMenuItem, Me.HelpDeskToolStripMenuItem, Me.ToolStripSeparator2, Me.ExitToolStripMenuItem})
         Me.rightclkmenu.Name = "rightclkmenu"
         Me.rightclkmenu.ShowImageMargin = False
         Me.rightclkmenu.Size = New System.Drawing.Size(153, 170)
@@ -1250,8 +1250,8 @@ Partial Class fMain
         Me.Controls.Add(Me.KeyLabel)
         Me.Controls.Add(Me.bOff)
         Me.Controls.Add(Me.bset)
-        Me.Controls.Add(Me.Button24)
-        Me.Controls.Add(Me.Button25)
+        Me.Controls.Add(Me.bminimize)
+        Me.Controls.Add(Me.btray)
         Me.Controls.Add(Me.HintLabel)
         Me.Controls.Add(Me.ExpressionBox)
         Me.Controls.Add(Me.DisplayBox)
@@ -1266,7 +1266,7 @@ Partial Class fMain
         Me.Controls.Add(Me.Digit8Button)
         Me.Controls.Add(Me.Digit9Button)
         Me.Controls.Add(Me.DivideButton)
-        Me.Controls.Add(Me.bbackspaca)
+        Me.Controls.Add(Me.bbackspace)
         Me.Controls.Add(Me.Digit4Button)
         Me.Controls.Add(Me.Digit5Button)
         Me.Controls.Add(Me.Digit6Button)
@@ -1359,14 +1359,14 @@ Partial Class fMain
 
     End Sub
     Friend WithEvents ltopic As System.Windows.Forms.Label
-    Friend WithEvents Button24 As System.Windows.Forms.Button
-    Friend WithEvents Button25 As System.Windows.Forms.Button
+    Friend WithEvents bminimize As System.Windows.Forms.Button
+    Friend WithEvents btray As System.Windows.Forms.Button
     Friend WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon
     Friend WithEvents rightclkmenu As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents HelpDeskToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MinimizeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Digit9Button As System.Windows.Forms.Button
     Friend WithEvents Digit6Button As System.Windows.Forms.Button
     Friend WithEvents Digit3Button As System.Windows.Forms.Button
@@ -1428,7 +1428,7 @@ Partial Class fMain
     Friend WithEvents DisplayBox As System.Windows.Forms.TextBox
     Friend WithEvents bstart As System.Windows.Forms.Button
     Friend WithEvents NewButton As System.Windows.Forms.Button
-    Friend WithEvents bbackspaca As System.Windows.Forms.Button
+    Friend WithEvents bbackspace As System.Windows.Forms.Button
     Friend WithEvents bpower As System.Windows.Forms.Button
     Friend WithEvents ExponentBox As System.Windows.Forms.TextBox
     Friend WithEvents bmRecall As System.Windows.Forms.Button
@@ -1459,11 +1459,11 @@ Partial Class fMain
     Friend WithEvents MemoryRecallButton As System.Windows.Forms.Button
     Friend WithEvents MemoryTimer As System.Windows.Forms.Timer
     Friend WithEvents tmem2 As System.Windows.Forms.TextBox
-    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ShowToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewCalculationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SettingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpDeskToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HintLabel As System.Windows.Forms.Label
     Friend WithEvents tmrtray As System.Windows.Forms.Timer
     Friend WithEvents ss2 As System.Windows.Forms.Button

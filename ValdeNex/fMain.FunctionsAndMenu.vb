@@ -134,7 +134,7 @@ Partial Public Class fMain
         fsettings.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem4_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem4.Click
+    Private Sub ToolStripMenuItem4_Click(sender As Object, e As EventArgs) Handles MinimizeToolStripMenuItem.Click
         Me.WindowState = FormWindowState.Minimized
     End Sub
     Private Sub tmem_TextChanged(sender As Object, e As EventArgs) Handles MemoryBox.TextChanged
@@ -161,7 +161,7 @@ Partial Public Class fMain
         AnswerBox.TextAlign = HorizontalAlignment.Left
         MemoryTimer.Enabled = True
     End Sub
-    Friend Sub ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem1.Click
+    Friend Sub ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ShowToolStripMenuItem.Click
         ' The window starts fully transparent. tstart then raises Opacity by 0.05 per tick,
         ' reaching 1 after about 20 ticks.
         Opacity = 0
@@ -173,13 +173,13 @@ Partial Public Class fMain
         NewButton.Focus()
     End Sub
 
-    Private Sub ToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem2.Click
+    Private Sub ToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles NewCalculationToolStripMenuItem.Click
         ToolStripMenuItem1_Click(sender, e)
         ' This runs only after the window has been restored.
         Button21_Click(sender, e)
     End Sub
 
-    Private Sub ToolStripMenuItem3_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem3.Click
+    Private Sub ToolStripMenuItem3_Click(sender As Object, e As EventArgs) Handles SettingsToolStripMenuItem.Click
         bset_Click(sender, e)
     End Sub
 
@@ -234,11 +234,11 @@ Partial Public Class fMain
         KeyLabel.ForeColor = Color.Navy
     End Sub
 
-    Friend Sub ToolStripMenuItem5_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem5.Click
+    Friend Sub ToolStripMenuItem5_Click(sender As Object, e As EventArgs) Handles AboutToolStripMenuItem.Click
         fAbout.Dispose()
         fAbout.ShowDialog()
     End Sub
-    Private Sub ToolStripMenuItem6_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem6.Click
+    Private Sub ToolStripMenuItem6_Click(sender As Object, e As EventArgs) Handles HelpDeskToolStripMenuItem.Click
         ' The clipboard text is set before Help.exe is launched, which overwrites the user's
         ' clipboard.
         My.Computer.Clipboard.SetText("calhhmain")

@@ -22,7 +22,7 @@ Partial Public Class fMain
             Button21_Click(sender, e)
         End If
         If e.KeyCode = Keys.Back Then
-            If bbackspaca.Enabled = True Then
+            If bbackspace.Enabled = True Then
                 Button1_Click_1(sender, e)
             End If
         End If
@@ -271,7 +271,7 @@ Partial Public Class fMain
         ' Bmath_Click only sets Enabled flags and the hint, so calling it a second time leaves the
         ' same state.
         Bmath_Click(sender, e)
-        bbackspaca.Enabled = True
+        bbackspace.Enabled = True
         DisplayBox.Focus()
     End Sub
 
@@ -290,7 +290,7 @@ Partial Public Class fMain
             DisplayBox.Text = DisplayBox.Text & "2"
         End If
         Bmath_Click(sender, e)
-        bbackspaca.Enabled = True
+        bbackspace.Enabled = True
         DisplayBox.Focus()
     End Sub
 
@@ -309,7 +309,7 @@ Partial Public Class fMain
             DisplayBox.Text = DisplayBox.Text & "3"
         End If
         Bmath_Click(sender, e)
-        bbackspaca.Enabled = True
+        bbackspace.Enabled = True
         DisplayBox.Focus()
     End Sub
 
@@ -328,7 +328,7 @@ Partial Public Class fMain
             DisplayBox.Text = DisplayBox.Text & "4"
         End If
         Bmath_Click(sender, e)
-        bbackspaca.Enabled = True
+        bbackspace.Enabled = True
         DisplayBox.Focus()
     End Sub
 
@@ -347,7 +347,7 @@ Partial Public Class fMain
             DisplayBox.Text = DisplayBox.Text & "5"
         End If
         Bmath_Click(sender, e)
-        bbackspaca.Enabled = True
+        bbackspace.Enabled = True
         DisplayBox.Focus()
     End Sub
 
@@ -365,7 +365,7 @@ Partial Public Class fMain
             DisplayBox.Text = DisplayBox.Text & "6"
         End If
         Bmath_Click(sender, e)
-        bbackspaca.Enabled = True
+        bbackspace.Enabled = True
         DisplayBox.Focus()
     End Sub
 
@@ -383,7 +383,7 @@ Partial Public Class fMain
             DisplayBox.Text = DisplayBox.Text & "7"
         End If
         Bmath_Click(sender, e)
-        bbackspaca.Enabled = True
+        bbackspace.Enabled = True
         DisplayBox.Focus()
     End Sub
 
@@ -401,7 +401,7 @@ Partial Public Class fMain
             DisplayBox.Text = DisplayBox.Text & "8"
         End If
         Bmath_Click(sender, e)
-        bbackspaca.Enabled = True
+        bbackspace.Enabled = True
         DisplayBox.Focus()
     End Sub
 
@@ -420,7 +420,7 @@ Partial Public Class fMain
             DisplayBox.Text = DisplayBox.Text & "9"
         End If
         Bmath_Click(sender, e)
-        bbackspaca.Enabled = True
+        bbackspace.Enabled = True
         DisplayBox.Focus()
     End Sub
 
@@ -481,7 +481,7 @@ Partial Public Class fMain
             DisplayBox.Text = DisplayBox.Text & "0"
         End If
 
-        bbackspaca.Enabled = True
+        bbackspace.Enabled = True
         DisplayBox.Focus()
     End Sub
 
@@ -560,7 +560,7 @@ Partial Public Class fMain
             ExpressionBox.Text = ExpressionBox.Text & "0."
         End If
 
-        bbackspaca.Enabled = True
+        bbackspace.Enabled = True
         ' Only one point is allowed per operand. bstart_Click re-enables it after the next
         ' operator.
         DecimalButton.Enabled = False
@@ -628,7 +628,7 @@ Partial Public Class fMain
         MultiplyXButton.Enabled = False
         DivideXButton.Enabled = False
         bfst.Enabled = True
-        bbackspaca.Enabled = False
+        bbackspace.Enabled = False
 
         CosFunctionButton.Enabled = False
         bsinx.Enabled = False

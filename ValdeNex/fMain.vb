@@ -4,13 +4,13 @@ Partial Public Class fMain
     Private WithEvents ExpressionBox As System.Windows.Forms.TextBox
     Private WithEvents tstart As System.Windows.Forms.Timer
 
-    Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button24.Click
+    Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bminimize.Click
         ' DisplayBox gets focus so typing goes to the display when the window is restored.
         Me.WindowState = FormWindowState.Minimized
         DisplayBox.Focus()
     End Sub
 
-    Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button25.Click
+    Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btray.Click
 
         ' Overwrites the stop marker rather than appending, so the file holds only "stop" after
         ' each hide to tray.
@@ -47,7 +47,7 @@ Partial Public Class fMain
     ''' End stops the process at once, without raising form closing events such as fMain_FormClosed,
     ''' so the tray icon is hidden here first.
     ''' </summary>
-    Private Sub HelpDeskToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpDeskToolStripMenuItem.Click
+    Private Sub HelpDeskToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
         NotifyIcon1.Visible = False
         End
     End Sub

@@ -24,7 +24,7 @@ Partial Class fsettings
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(fsettings))
-        Me.Button25 = New System.Windows.Forms.Button()
+        Me.bclose = New System.Windows.Forms.Button()
         Me.ltopic = New System.Windows.Forms.Label()
         Me.sys = New System.Windows.Forms.Button()
         Me.x = New System.Windows.Forms.TextBox()
@@ -80,8 +80,8 @@ Partial Class fsettings
         Me.RadioButton4 = New System.Windows.Forms.RadioButton()
         Me.fontD = New System.Windows.Forms.FontDialog()
         Me.rightclkmenu = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.ToolStripMenuItem5 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem6 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HelpDeskToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.TabControl1.SuspendLayout()
         Me.TabPage1.SuspendLayout()
@@ -100,18 +100,18 @@ Partial Class fsettings
         Me.rightclkmenu.SuspendLayout()
         Me.SuspendLayout()
         '
-        'Button25
+        'bclose
         '
-        Me.Button25.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.Button25.BackgroundImage = My.Resources.Resources.bclose
-        Me.Button25.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
-        Me.Button25.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.Button25.Location = New System.Drawing.Point(333, 4)
-        Me.Button25.Name = "Button25"
-        Me.Button25.Size = New System.Drawing.Size(18, 18)
-        Me.Button25.TabIndex = 133
-        Me.Button25.TabStop = False
-        Me.Button25.UseVisualStyleBackColor = True
+        Me.bclose.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.bclose.BackgroundImage = My.Resources.Resources.bclose
+        Me.bclose.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.bclose.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.bclose.Location = New System.Drawing.Point(333, 4)
+        Me.bclose.Name = "bclose"
+        Me.bclose.Size = New System.Drawing.Size(18, 18)
+        Me.bclose.TabIndex = 133
+        Me.bclose.TabStop = False
+        Me.bclose.UseVisualStyleBackColor = True
         '
         'ltopic
         '
@@ -722,26 +722,26 @@ Partial Class fsettings
         'rightclkmenu
         '
         Me.rightclkmenu.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
-        Me.rightclkmenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem5, Me.ToolStripMenuItem6, Me.ToolStripSeparator1})
+        Me.rightclkmenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutToolStripMenuItem, Me.HelpDeskToolStripMenuItem, Me.ToolStripSeparator1})
         Me.rightclkmenu.Name = "rightclkmenu"
         Me.rightclkmenu.ShowImageMargin = False
         Me.rightclkmenu.Size = New System.Drawing.Size(134, 54)
         '
-        'ToolStripMenuItem5
+        'AboutToolStripMenuItem
         '
-        Me.ToolStripMenuItem5.ForeColor = System.Drawing.Color.Black
-        Me.ToolStripMenuItem5.Name = "ToolStripMenuItem5"
-        Me.ToolStripMenuItem5.ShortcutKeys = System.Windows.Forms.Keys.F2
-        Me.ToolStripMenuItem5.Size = New System.Drawing.Size(133, 22)
-        Me.ToolStripMenuItem5.Text = "About..."
+        Me.AboutToolStripMenuItem.ForeColor = System.Drawing.Color.Black
+        Me.AboutToolStripMenuItem.Name = "AboutToolStripMenuItem"
+        Me.AboutToolStripMenuItem.ShortcutKeys = System.Windows.Forms.Keys.F2
+        Me.AboutToolStripMenuItem.Size = New System.Drawing.Size(133, 22)
+        Me.AboutToolStripMenuItem.Text = "About..."
         '
-        'ToolStripMenuItem6
+        'HelpDeskToolStripMenuItem
         '
-        Me.ToolStripMenuItem6.ForeColor = System.Drawing.Color.Black
-        Me.ToolStripMenuItem6.Name = "ToolStripMenuItem6"
-        Me.ToolStripMenuItem6.ShortcutKeys = System.Windows.Forms.Keys.F1
-        Me.ToolStripMenuItem6.Size = New System.Drawing.Size(133, 22)
-        Me.ToolStripMenuItem6.Text = "Help Dek..."
+        Me.HelpDeskToolStripMenuItem.ForeColor = System.Drawing.Color.Black
+        Me.HelpDeskToolStripMenuItem.Name = "HelpDeskToolStripMenuItem"
+        Me.HelpDeskToolStripMenuItem.ShortcutKeys = System.Windows.Forms.Keys.F1
+        Me.HelpDeskToolStripMenuItem.Size = New System.Drawing.Size(133, 22)
+        Me.HelpDeskToolStripMenuItem.Text = "Help Dek..."
         '
         'ToolStripSeparator1
         '
@@ -765,7 +765,7 @@ Partial Class fsettings
         Me.Controls.Add(Me.sys)
         Me.Controls.Add(Me.x)
         Me.Controls.Add(Me.y)
-        Me.Controls.Add(Me.Button25)
+        Me.Controls.Add(Me.bclose)
         Me.Controls.Add(Me.ltopic)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
@@ -802,7 +802,7 @@ Partial Class fsettings
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents Button25 As System.Windows.Forms.Button
+    Friend WithEvents bclose As System.Windows.Forms.Button
     Friend WithEvents ltopic As System.Windows.Forms.Label
     Friend WithEvents sys As System.Windows.Forms.Button
     Friend WithEvents x As System.Windows.Forms.TextBox
@@ -858,7 +858,7 @@ Partial Class fsettings
     Friend WithEvents chksound As System.Windows.Forms.CheckBox
     Friend WithEvents fontD As System.Windows.Forms.FontDialog
     Friend WithEvents rightclkmenu As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpDeskToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
 End Class

@@ -69,7 +69,7 @@ Public Class fsettings
         End If
     End Sub
 
-    Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button25.Click
+    Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bclose.Click
         bcan_Click(sender, e)
     End Sub
 
@@ -166,11 +166,11 @@ Public Class fsettings
         Me.Close()
     End Sub
 
-    Private Sub ToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem5.Click
+    Private Sub ToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
         fMain.ToolStripMenuItem5_Click(sender, e)
     End Sub
 
-    Private Sub ToolStripMenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem6.Click
+    Private Sub ToolStripMenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpDeskToolStripMenuItem.Click
         My.Computer.Clipboard.SetText("calhhset")
         ' currpath must lack a trailing backslash. Wait is False, so the dialog does not block.
         Shell(My.Settings.currpath & "\Help.exe", AppWinStyle.MinimizedFocus, False, -1)
