@@ -21,9 +21,9 @@ Public Class Fkeys
         web.Navigate(My.MySettings.Default.currpath & "\index.htm")
     End Sub
 #End Region
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bhide.Click
+    Private Sub Bhide_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bhide.Click
         ' The main window does the hiding, so it can close the panel.
-        fMain.Label1_Click(sender, e)
+        fMain.KeyLabel_Click(sender, e)
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

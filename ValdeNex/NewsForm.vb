@@ -14,7 +14,7 @@ Public Class NewsForm
     End Sub
 
     ' MOVE THE CONTROL
-    Private Sub alset_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub NewsForm_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         ' The grab offset is kept as text in hidden boxes and converted back on release, so the
         ' form jumps there only when the button is let go.
         OffsetXBox.Text = Control.MousePosition.X - Me.Left
@@ -24,7 +24,7 @@ Public Class NewsForm
         TestButton.Enabled = False
     End Sub
 
-    Private Sub alset_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+    Private Sub NewsForm_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
         ' TestButton's Enabled flag marks a drag in progress; only a press on the form or panel
         ' clears it, so a stray release moves nothing.
         If TestButton.Enabled = False Then
@@ -54,11 +54,11 @@ Public Class NewsForm
         Me.Close()
     End Sub
 
-    Private Sub ToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
-        fMain.ToolStripMenuItem5_Click(sender, e)
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
+        fMain.AboutToolStripMenuItem_Click(sender, e)
     End Sub
 
-    Private Sub ToolStripMenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpDeskToolStripMenuItem.Click
+    Private Sub HelpDeskToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpDeskToolStripMenuItem.Click
         Shell(My.Settings.currpath & "\Help.exe")
     End Sub
 
@@ -66,7 +66,7 @@ Public Class NewsForm
         Shell(My.Settings.currpath & "\Help.exe")
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bshow.Click
+    Private Sub bshow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bshow.Click
         ' A height of 35 is the collapsed state that Load sets.
         If Me.Height <= 35 Then
             Me.Height = 485

@@ -3,7 +3,7 @@ Public Class fAbout
     ''' <summary>
     ''' The OK button, bok, is both AcceptButton and CancelButton, so Enter and Esc also close the form.
     ''' </summary>
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bok.Click
+    Private Sub bok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bok.Click
         Me.Close()
     End Sub
    
@@ -78,7 +78,7 @@ Public Class fAbout
     ''' The hidden x and y boxes hold the cursor offset from the form's corner. TestButton.Enabled =
     ''' False marks a drag in progress.
     ''' </summary>
-    Private Sub finfo_MouseDown1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub fAbout_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
 
         x.Text = MousePosition.X - Me.Left
         y.Text = MousePosition.Y - Me.Top
@@ -87,7 +87,7 @@ Public Class fAbout
         TestButton.Enabled = False
     End Sub
 
-    Private Sub finfo_MouseUp1(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+    Private Sub fAbout_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
         ' The form moves only on release, and only if a MouseDown on the form began the drag.
         If TestButton.Enabled = False Then
             Me.Left = MousePosition.X - x.Text
@@ -101,7 +101,7 @@ Public Class fAbout
     ''' This runs every 1000 ms (the designer sets the interval). It repeats the scaling in
     ''' fAbout_Load, so a change to one must be copied to the other.
     ''' </summary>
-    Private Sub tmem_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MemoryTimer.Tick
+    Private Sub MemoryTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MemoryTimer.Tick
         MemoryValueLabel.Text = My.Application.Info.WorkingSet
 
         If MemoryValueLabel.Text > 1000000000 Then

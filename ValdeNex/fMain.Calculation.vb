@@ -3,7 +3,7 @@ Imports System.text
 Partial Public Class fMain
     Inherits System.Windows.Forms.Form
 
-    Private Sub tq_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExpressionBox.TextChanged
+    Private Sub ExpressionBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExpressionBox.TextChanged
         ' The height is doubled only from 21, so typing past 32 characters grows the box once, to
         ' 42, instead of doubling it on every keystroke.
         If ExpressionBox.Text.Length > 32 Then
@@ -473,7 +473,7 @@ Partial Public Class fMain
     End Sub
 
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bbackspace.Click
+    Private Sub bbackspace_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bbackspace.Click
         ss2_Click(sender, e)
         ' With no digits on the display there is nothing to delete, and no operand to apply an
         ' operator to.
@@ -496,7 +496,7 @@ Partial Public Class fMain
         DisplayBox.Focus()
     End Sub
 
-    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bsquar.Click
+    Private Sub bsquar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bsquar.Click
 
         ss1_Click(sender, e)
         HintLabel.Text = "Insert a value to get the square root"
@@ -522,7 +522,7 @@ Partial Public Class fMain
 
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bpower.Click
+    Private Sub bpower_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bpower.Click
         ss1_Click(sender, e)
         HintLabel.Text = "Insert a value as a power"
         bpowerx.Enabled = True
@@ -536,7 +536,7 @@ Partial Public Class fMain
         DisplayBox.Focus()
     End Sub
 
-    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bmPlus.Click
+    Private Sub bmPlus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bmPlus.Click
         ss2_Click(sender, e)
 
         ' A calculation still in progress is finished first, so AnswerBox holds a result before it
@@ -559,7 +559,7 @@ Partial Public Class fMain
         My.Settings.Save()
     End Sub
 
-    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bmMinus.Click
+    Private Sub bmMinus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bmMinus.Click
         ss2_Click(sender, e)
 
         If NewButton.Enabled = False Then
@@ -577,7 +577,7 @@ Partial Public Class fMain
         My.Settings.Save()
     End Sub
 
-    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bmRecall.Click
+    Private Sub bmRecall_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bmRecall.Click
 
         ss2_Click(sender, e)
 
@@ -601,7 +601,7 @@ Partial Public Class fMain
 
     End Sub
 
-    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bmClear.Click
+    Private Sub bmClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bmClear.Click
 
         ss2_Click(sender, e)
 
@@ -616,7 +616,7 @@ Partial Public Class fMain
     End Sub
 
 
-    Private Sub Button18_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CosButton.Click
+    Private Sub CosButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CosButton.Click
         ss1_Click(sender, e)
         HintLabel.Text = "Insert a angle"
 
@@ -641,7 +641,7 @@ Partial Public Class fMain
         DisplayBox.Focus()
     End Sub
 
-    Private Sub Button20_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SinButton.Click
+    Private Sub SinButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SinButton.Click
 
         ss1_Click(sender, e)
 
@@ -666,7 +666,7 @@ Partial Public Class fMain
         DisplayBox.Focus()
     End Sub
 
-    Private Sub Button22_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TanButton.Click
+    Private Sub TanButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TanButton.Click
 
         ss1_Click(sender, e)
 

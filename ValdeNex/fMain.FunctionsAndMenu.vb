@@ -52,7 +52,7 @@ Partial Public Class fMain
 
     End Sub
 
-    Private Sub Button23_Click(sender As Object, e As EventArgs) Handles Log10Button.Click
+    Private Sub Log10Button_Click(sender As Object, e As EventArgs) Handles Log10Button.Click
         ss1_Click(sender, e)
         HintLabel.Text = "Insert a number to get the logarithm"
         ' The expression is cleared only when a new entry starts. Otherwise "log" or "lg" is
@@ -117,7 +117,7 @@ Partial Public Class fMain
         End If
     End Sub
 
-    Private Sub Button26_Click(sender As Object, e As EventArgs) Handles bOff.Click
+    Private Sub bOff_Click(sender As Object, e As EventArgs) Handles bOff.Click
         My.Computer.FileSystem.WriteAllText("C:\Alrotro\status.sni", "1", False)
         End
     End Sub
@@ -134,10 +134,10 @@ Partial Public Class fMain
         fsettings.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem4_Click(sender As Object, e As EventArgs) Handles MinimizeToolStripMenuItem.Click
+    Private Sub MinimizeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MinimizeToolStripMenuItem.Click
         Me.WindowState = FormWindowState.Minimized
     End Sub
-    Private Sub tmem_TextChanged(sender As Object, e As EventArgs) Handles MemoryBox.TextChanged
+    Private Sub MemoryBox_TextChanged(sender As Object, e As EventArgs) Handles MemoryBox.TextChanged
         ' The recall button is shown only while the memory text is something other than exactly
         ' "0".
         If MemoryBox.Text = "0" Then
@@ -147,13 +147,13 @@ Partial Public Class fMain
         End If
     End Sub
 
-    Private Sub tmrmem_Tick(sender As Object, e As EventArgs) Handles MemoryTimer.Tick
+    Private Sub MemoryTimer_Tick(sender As Object, e As EventArgs) Handles MemoryTimer.Tick
         AnswerBox.Text = tmem2.Text
         AnswerBox.TextAlign = HorizontalAlignment.Right
         MemoryTimer.Enabled = False
     End Sub
 
-    Private Sub bmem_Click(sender As Object, e As EventArgs) Handles MemoryRecallButton.Click
+    Private Sub MemoryRecallButton_Click(sender As Object, e As EventArgs) Handles MemoryRecallButton.Click
         ' The current answer is saved in tmem2 so that MemoryTimer can restore it after the memory
         ' value has been shown briefly.
         tmem2.Text = AnswerBox.Text
@@ -161,7 +161,7 @@ Partial Public Class fMain
         AnswerBox.TextAlign = HorizontalAlignment.Left
         MemoryTimer.Enabled = True
     End Sub
-    Friend Sub ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ShowToolStripMenuItem.Click
+    Friend Sub ShowToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ShowToolStripMenuItem.Click
         ' The window starts fully transparent. tstart then raises Opacity by 0.05 per tick,
         ' reaching 1 after about 20 ticks.
         Opacity = 0
@@ -173,13 +173,13 @@ Partial Public Class fMain
         NewButton.Focus()
     End Sub
 
-    Private Sub ToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles NewCalculationToolStripMenuItem.Click
-        ToolStripMenuItem1_Click(sender, e)
+    Private Sub NewCalculationToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NewCalculationToolStripMenuItem.Click
+        ShowToolStripMenuItem_Click(sender, e)
         ' This runs only after the window has been restored.
-        Button21_Click(sender, e)
+        ClearAllButton_Click(sender, e)
     End Sub
 
-    Private Sub ToolStripMenuItem3_Click(sender As Object, e As EventArgs) Handles SettingsToolStripMenuItem.Click
+    Private Sub SettingsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SettingsToolStripMenuItem.Click
         bset_Click(sender, e)
     End Sub
 
@@ -192,7 +192,7 @@ Partial Public Class fMain
         If i = "start" Then
             Exit Sub
         End If
-        Button25_Click(sender, e)
+        btray_Click(sender, e)
         tmrtray.Enabled = False
         tmrtrayup.Enabled = True
     End Sub
@@ -217,7 +217,7 @@ Partial Public Class fMain
         End If
     End Sub
 
-    Friend Sub Label1_Click(sender As Object, e As EventArgs) Handles KeyLabel.Click
+    Friend Sub KeyLabel_Click(sender As Object, e As EventArgs) Handles KeyLabel.Click
         If Fkeys.Visible = False Then
             Fkeys.Show()
         Else
@@ -226,19 +226,19 @@ Partial Public Class fMain
 
     End Sub
 
-    Private Sub Label1_MouseHover(sender As Object, e As EventArgs) Handles KeyLabel.MouseHover
+    Private Sub KeyLabel_MouseHover(sender As Object, e As EventArgs) Handles KeyLabel.MouseHover
         KeyLabel.ForeColor = Color.Red
     End Sub
 
-    Private Sub lkey_MouseLeave(sender As Object, e As EventArgs) Handles KeyLabel.MouseLeave
+    Private Sub KeyLabel_MouseLeave(sender As Object, e As EventArgs) Handles KeyLabel.MouseLeave
         KeyLabel.ForeColor = Color.Navy
     End Sub
 
-    Friend Sub ToolStripMenuItem5_Click(sender As Object, e As EventArgs) Handles AboutToolStripMenuItem.Click
+    Friend Sub AboutToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutToolStripMenuItem.Click
         fAbout.Dispose()
         fAbout.ShowDialog()
     End Sub
-    Private Sub ToolStripMenuItem6_Click(sender As Object, e As EventArgs) Handles HelpDeskToolStripMenuItem.Click
+    Private Sub HelpDeskToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HelpDeskToolStripMenuItem.Click
         ' The clipboard text is set before Help.exe is launched, which overwrites the user's
         ' clipboard.
         My.Computer.Clipboard.SetText("calhhmain")
@@ -251,7 +251,7 @@ Partial Public Class fMain
         If i = "start" Then
             ' The window is restored only when the file reads "start" again. Until then, polling
             ' continues.
-            ToolStripMenuItem1_Click(sender, e)
+            ShowToolStripMenuItem_Click(sender, e)
             tmrtrayup.Enabled = False
         Else
 

@@ -19,39 +19,39 @@ Partial Public Class fMain
 
         End If
         If e.KeyCode = Keys.Delete Then
-            Button21_Click(sender, e)
+            ClearAllButton_Click(sender, e)
         End If
         If e.KeyCode = Keys.Back Then
             If bbackspace.Enabled = True Then
-                Button1_Click_1(sender, e)
+                bbackspace_Click(sender, e)
             End If
         End If
         If e.KeyCode = Keys.Insert Then
             If SinButton.Enabled = True Then
-                Button20_Click_1(sender, e)
+                SinButton_Click(sender, e)
             End If
         End If
         If e.KeyCode = Keys.Home Then
             If CosButton.Enabled = True Then
-                Button18_Click_1(sender, e)
+                CosButton_Click(sender, e)
             End If
         End If
         If e.KeyCode = Keys.PageUp Then
             If TanButton.Enabled = True Then
-                Button22_Click_1(sender, e)
+                TanButton_Click(sender, e)
             End If
         End If
         If e.KeyCode = Keys.PageDown Then
             If Log10Button.Enabled = True Then
-                Button23_Click(sender, e)
+                Log10Button_Click(sender, e)
             End If
         End If
         ' Space toggles the expanded layout, the same as clicking bsize.
         If e.KeyCode = Keys.Space Then
-            Button22_Click(sender, e)
+            bsize_Click(sender, e)
         End If
         If e.KeyCode = Keys.Escape Then
-            Button25_Click(sender, e)
+            btray_Click(sender, e)
         End If
     End Sub
     ''' <summary>
@@ -60,39 +60,39 @@ Partial Public Class fMain
     ''' </summary>
     Private Sub fMain_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         If e.KeyChar = "1" Then
-            Button11_Click(sender, e)
+            Digit1Button_Click(sender, e)
 
         End If
         If e.KeyChar = "2" Then
-            Button7_Click(sender, e)
+            Digit2Button_Click(sender, e)
         End If
         If e.KeyChar = "3" Then
-            Button4_Click(sender, e)
+            Digit3Button_Click(sender, e)
         End If
         If e.KeyChar = "4" Then
-            Button12_Click(sender, e)
+            Digit4Button_Click(sender, e)
         End If
         If e.KeyChar = "5" Then
-            Button8_Click(sender, e)
+            Digit5Button_Click(sender, e)
         End If
         If e.KeyChar = "6" Then
-            Button3_Click(sender, e)
+            Digit6Button_Click(sender, e)
         End If
         If e.KeyChar = "7" Then
-            Button13_Click(sender, e)
+            Digit7Button_Click(sender, e)
         End If
         If e.KeyChar = "8" Then
-            Button9_Click(sender, e)
+            Digit8Button_Click(sender, e)
         End If
         If e.KeyChar = "9" Then
-            Button2_Click(sender, e)
+            Digit9Button_Click(sender, e)
         End If
         If e.KeyChar = "0" Then
-            Button6_Click(sender, e)
+            Digit0Button_Click(sender, e)
         End If
         If e.KeyChar = "." Then
             If DecimalButton.Enabled = True Then
-                Button10_Click(sender, e)
+                DecimalButton_Click(sender, e)
             End If
 
         End If
@@ -130,32 +130,32 @@ Partial Public Class fMain
         ' Each letter key is matched in upper and lower case, so Caps Lock makes no difference.
         If e.KeyChar = "s" Or e.KeyChar = "S" Then
             If bsquar.Enabled = True Then
-                Button19_Click(sender, e)
+                bsquar_Click(sender, e)
             End If
         End If
         If e.KeyChar = "e" Or e.KeyChar = "E" Then
             If bpower.Enabled = True Then
-                Button5_Click(sender, e)
+                bpower_Click(sender, e)
             End If
         End If
         If e.KeyChar = "Z" Or e.KeyChar = "z" Then
             If bmPlus.Enabled = True Then
-                Button15_Click(sender, e)
+                bmPlus_Click(sender, e)
             End If
         End If
         If e.KeyChar = "X" Or e.KeyChar = "x" Then
             If bmMinus.Enabled = True Then
-                Button17_Click(sender, e)
+                bmMinus_Click(sender, e)
             End If
         End If
         If e.KeyChar = "C" Or e.KeyChar = "c" Then
             If bmRecall.Enabled = True Then
-                Button14_Click(sender, e)
+                bmRecall_Click(sender, e)
             End If
         End If
         If e.KeyChar = "V" Or e.KeyChar = "v" Then
             If bmClear.Enabled = True Then
-                Button16_Click(sender, e)
+                bmClear_Click(sender, e)
             End If
         End If
     End Sub
@@ -182,7 +182,7 @@ Partial Public Class fMain
         End If
         ExpressionBox.Height = 21
         ' Position setting 1 centres the window. Any other value restores the last saved Left and
-        ' Top. Setting 2 is the one that alset_MouseUp keeps up to date.
+        ' Top. Setting 2 is the one that fMain_MouseUp keeps up to date.
         If My.Settings.position = 1 Then
             Me.StartPosition = FormStartPosition.CenterScreen
         Else
@@ -199,7 +199,7 @@ Partial Public Class fMain
         ' Calling the size toggle at load starts the window expanded. It also moves Left by 123,
         ' the same as a click.
         If My.Settings.complex = True Then
-            Button22_Click(sender, e)
+            bsize_Click(sender, e)
         End If
         If My.Settings.defont = False Then
             AnswerBox.Font = My.Settings.font
@@ -221,14 +221,14 @@ Partial Public Class fMain
     ''' Stores the cursor's offset from the window's top-left corner as text. SystemButton.Enabled =
     ''' False marks a drag as in progress until MouseUp.
     ''' </summary>
-    Private Sub alset_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub fMain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         XTextBox.Text = Control.MousePosition.X - Me.Left
         YTextBox.Text = Control.MousePosition.Y - Me.Top
         Me.Cursor = Cursors.SizeAll
         SystemButton.Enabled = False
     End Sub
 
-    Private Sub alset_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+    Private Sub fMain_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
         If SystemButton.Enabled = False Then
             ' The stored text offsets are converted back to numbers. Example: cursor at X 500 with
             ' Left 420 stores 80. Releasing at X 700 sets Left to 620. The window moves once, on
@@ -250,7 +250,7 @@ Partial Public Class fMain
         End If
     End Sub
 
-    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Digit1Button.Click
+    Private Sub Digit1Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Digit1Button.Click
         ss1_Click(sender, e)
         ' NewButton enabled means the last expression is finished, so the first digit starts a
         ' fresh ExpressionBox.
@@ -275,7 +275,7 @@ Partial Public Class fMain
         DisplayBox.Focus()
     End Sub
 
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Digit2Button.Click
+    Private Sub Digit2Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Digit2Button.Click
         ss1_Click(sender, e)
         If NewButton.Enabled = True Then
             ExpressionBox.Clear()
@@ -294,7 +294,7 @@ Partial Public Class fMain
         DisplayBox.Focus()
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Digit3Button.Click
+    Private Sub Digit3Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Digit3Button.Click
         ss1_Click(sender, e)
         If NewButton.Enabled = True Then
             ExpressionBox.Clear()
@@ -313,7 +313,7 @@ Partial Public Class fMain
         DisplayBox.Focus()
     End Sub
 
-    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Digit4Button.Click
+    Private Sub Digit4Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Digit4Button.Click
         ss1_Click(sender, e)
         If NewButton.Enabled = True Then
             ExpressionBox.Clear()
@@ -332,7 +332,7 @@ Partial Public Class fMain
         DisplayBox.Focus()
     End Sub
 
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Digit5Button.Click
+    Private Sub Digit5Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Digit5Button.Click
         ss1_Click(sender, e)
         If NewButton.Enabled = True Then
             ExpressionBox.Clear()
@@ -351,7 +351,7 @@ Partial Public Class fMain
         DisplayBox.Focus()
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Digit6Button.Click
+    Private Sub Digit6Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Digit6Button.Click
         ss1_Click(sender, e)
         If NewButton.Enabled = True Then
             ExpressionBox.Clear()
@@ -369,7 +369,7 @@ Partial Public Class fMain
         DisplayBox.Focus()
     End Sub
 
-    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Digit7Button.Click
+    Private Sub Digit7Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Digit7Button.Click
         ss1_Click(sender, e)
         If NewButton.Enabled = True Then
             ExpressionBox.Clear()
@@ -387,7 +387,7 @@ Partial Public Class fMain
         DisplayBox.Focus()
     End Sub
 
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Digit8Button.Click
+    Private Sub Digit8Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Digit8Button.Click
         ss1_Click(sender, e)
         If NewButton.Enabled = True Then
             ExpressionBox.Clear()
@@ -405,7 +405,7 @@ Partial Public Class fMain
         DisplayBox.Focus()
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Digit9Button.Click
+    Private Sub Digit9Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Digit9Button.Click
         ss1_Click(sender, e)
         If NewButton.Enabled = True Then
             ExpressionBox.Clear()
@@ -456,15 +456,15 @@ Partial Public Class fMain
         End If
     End Sub
 
-    Private Sub t2_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles AnswerBox.MouseClick
+    Private Sub AnswerBox_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles AnswerBox.MouseClick
         ExpressionBox.Height = 21
     End Sub
 
-    Private Sub t2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AnswerBox.TextChanged
+    Private Sub AnswerBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AnswerBox.TextChanged
 
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Digit0Button.Click
+    Private Sub Digit0Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Digit0Button.Click
         ss1_Click(sender, e)
         If NewButton.Enabled = True Then
             ExpressionBox.Clear()
@@ -485,11 +485,11 @@ Partial Public Class fMain
         DisplayBox.Focus()
     End Sub
 
-    Private Sub TextBox6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmul5.TextChanged
+    Private Sub tmul5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmul5.TextChanged
 
     End Sub
 
-    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bsize.Click
+    Private Sub bsize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bsize.Click
         My.Computer.Audio.Stop()
 
         ' The caption of bsize doubles as the state flag: "A" means compact and "H" means
@@ -544,7 +544,7 @@ Partial Public Class fMain
 
     End Sub
 
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DecimalButton.Click
+    Private Sub DecimalButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DecimalButton.Click
         ss1_Click(sender, e)
         If NewButton.Enabled = True Then
             ExpressionBox.Clear()
@@ -611,7 +611,7 @@ Partial Public Class fMain
         DisplayBox.Focus()
     End Sub
 
-    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearAllButton.Click
+    Private Sub ClearAllButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearAllButton.Click
         ss2_Click(sender, e)
         HintLabel.Text = "Insert a formula to calculate"
         ' Enabling NewButton makes the next digit start a new expression.

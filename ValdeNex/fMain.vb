@@ -4,13 +4,13 @@ Partial Public Class fMain
     Private WithEvents ExpressionBox As System.Windows.Forms.TextBox
     Private WithEvents tstart As System.Windows.Forms.Timer
 
-    Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bminimize.Click
+    Private Sub bminimize_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bminimize.Click
         ' DisplayBox gets focus so typing goes to the display when the window is restored.
         Me.WindowState = FormWindowState.Minimized
         DisplayBox.Focus()
     End Sub
 
-    Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btray.Click
+    Private Sub btray_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btray.Click
 
         ' Overwrites the stop marker rather than appending, so the file holds only "stop" after
         ' each hide to tray.
@@ -39,7 +39,7 @@ Partial Public Class fMain
     Private Sub NotifyIcon1_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NotifyIcon1.MouseDoubleClick
         ' Reuses the menu item's handler, so double-clicking the icon and choosing that menu entry
         ' reopen the window the same way.
-        ToolStripMenuItem1_Click(sender, e)
+        ShowToolStripMenuItem_Click(sender, e)
 
     End Sub
 
@@ -47,7 +47,7 @@ Partial Public Class fMain
     ''' End stops the process at once, without raising form closing events such as fMain_FormClosed,
     ''' so the tray icon is hidden here first.
     ''' </summary>
-    Private Sub HelpDeskToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
         NotifyIcon1.Visible = False
         End
     End Sub

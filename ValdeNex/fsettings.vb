@@ -51,7 +51,7 @@ Public Class fsettings
     ''' disabled sys marks a drag in progress. Example: press at screen X 500 with Left 420 gives
     ''' offset 80.
     ''' </summary>
-    Private Sub alset_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub fsettings_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         x.Text = CStr(MousePosition.X - Me.Left)
         y.Text = CStr(MousePosition.Y - Me.Top)
         Me.Cursor = System.Windows.Forms.Cursors.SizeAll
@@ -60,7 +60,7 @@ Public Class fsettings
     ''' <summary>
     ''' The form moves only on release. With offset 80, releasing at X 600 sets Left to 520.
     ''' </summary>
-    Private Sub alset_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+    Private Sub fsettings_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
         If sys.Enabled = False Then
             Me.Left = CInt(MousePosition.X - CDbl(x.Text))
             Me.Top = CInt(MousePosition.Y - CDbl(y.Text))
@@ -69,7 +69,7 @@ Public Class fsettings
         End If
     End Sub
 
-    Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bclose.Click
+    Private Sub bclose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bclose.Click
         bcan_Click(sender, e)
     End Sub
 
@@ -166,17 +166,17 @@ Public Class fsettings
         Me.Close()
     End Sub
 
-    Private Sub ToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
-        fMain.ToolStripMenuItem5_Click(sender, e)
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
+        fMain.AboutToolStripMenuItem_Click(sender, e)
     End Sub
 
-    Private Sub ToolStripMenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpDeskToolStripMenuItem.Click
+    Private Sub HelpDeskToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpDeskToolStripMenuItem.Click
         My.Computer.Clipboard.SetText("calhhset")
         ' currpath must lack a trailing backslash. Wait is False, so the dialog does not block.
         Shell(My.Settings.currpath & "\Help.exe", AppWinStyle.MinimizedFocus, False, -1)
     End Sub
 
     Private Sub bhelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bhelp.Click
-        ToolStripMenuItem6_Click(sender, e)
+        HelpDeskToolStripMenuItem_Click(sender, e)
     End Sub
 End Class
