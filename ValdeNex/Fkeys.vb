@@ -2,9 +2,7 @@ Public Class Fkeys
     Private Sub Fkeys_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' KeyPreview is on, so F1 arrives here even while a button has focus.
         If e.KeyCode = Keys.F1 Then
-            Dim Str As String
-            Str = My.MySettings.Default.currpath
-            Shell(Str & "\Help.exe", AppWinStyle.NormalFocus)
+            Shell(My.MySettings.Default.currpath & "\Help.exe", AppWinStyle.NormalFocus)
         End If
     End Sub
 
@@ -41,9 +39,7 @@ Public Class Fkeys
         web.GoForward()
     End Sub
     Private Sub BHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BHelp.Click
-        Dim Str As String
-        Str = My.MySettings.Default.currpath
-        Shell(Str & "\Help.exe", AppWinStyle.NormalFocus)
+        Shell(My.MySettings.Default.currpath & "\Help.exe", AppWinStyle.NormalFocus)
     End Sub
 
 End Class

@@ -18,9 +18,7 @@ Public Class fAbout
     End Sub
 
     Private Sub fAbout_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim ico As Icon = SystemIcons.WinLogo
-
-        ico = Icon.ExtractAssociatedIcon(Application.ExecutablePath)
+        Dim ico As Icon = Icon.ExtractAssociatedIcon(Application.ExecutablePath)
         picon.BackgroundImage = ico.ToBitmap
         ico.Dispose()
 

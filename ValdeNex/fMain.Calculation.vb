@@ -390,8 +390,7 @@ Partial Public Class fMain
             ' An empty display means equals came straight after an operator. The trailing operator
             ' character is dropped before "=" is added. Remove throws if ExpressionBox is empty.
             If DisplayBox.Text = Nothing Then
-                Dim T As String = ExpressionBox.Text.Remove(ExpressionBox.TextLength - 1, 1)
-                ExpressionBox.Text = T & "="
+                ExpressionBox.Text = ExpressionBox.Text.Remove(ExpressionBox.TextLength - 1, 1) & "="
             Else
                 ExpressionBox.Text = ExpressionBox.Text & "="
             End If
@@ -486,11 +485,8 @@ Partial Public Class fMain
         Else
             ' The last character is removed from both boxes because the expression is expected to
             ' end with the digits on the display.
-            Dim new_tq1 As String = DisplayBox.Text.Remove(DisplayBox.TextLength - 1, 1)
-
-            Dim new_tq As String = ExpressionBox.Text.Remove(ExpressionBox.TextLength - 1, 1)
-            DisplayBox.Text = new_tq1
-            ExpressionBox.Text = new_tq
+            DisplayBox.Text = DisplayBox.Text.Remove(DisplayBox.TextLength - 1, 1)
+            ExpressionBox.Text = ExpressionBox.Text.Remove(ExpressionBox.TextLength - 1, 1)
 
         End If
         DisplayBox.Focus()

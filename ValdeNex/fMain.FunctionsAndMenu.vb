@@ -184,12 +184,9 @@ Partial Public Class fMain
     End Sub
 
     Private Sub tmrtray_Tick(sender As Object, e As EventArgs) Handles tmrtray.Tick
-        Dim i As String
-        ' ReadAllText throws if the file is missing.
-        i = My.Computer.FileSystem.ReadAllText("C:\Alrotro\cal.sni")
-        ' While the file reads "start", the window stays up. Any other content hides it and hands
-        ' polling over to tmrtrayup.
-        If i = "start" Then
+        ' ReadAllText throws if the file is missing. While the file reads "start", the window stays
+        ' up. Any other content hides it and hands polling over to tmrtrayup.
+        If My.Computer.FileSystem.ReadAllText("C:\Alrotro\cal.sni") = "start" Then
             Exit Sub
         End If
         btray_Click(sender, e)
@@ -246,9 +243,7 @@ Partial Public Class fMain
     End Sub
 
     Private Sub tmrtrayup_Tick(sender As Object, e As EventArgs) Handles tmrtrayup.Tick
-        Dim i As String
-        i = My.Computer.FileSystem.ReadAllText("C:\Alrotro\cal.sni")
-        If i = "start" Then
+        If My.Computer.FileSystem.ReadAllText("C:\Alrotro\cal.sni") = "start" Then
             ' The window is restored only when the file reads "start" again. Until then, polling
             ' continues.
             ShowToolStripMenuItem_Click(sender, e)

@@ -162,8 +162,6 @@ Partial Public Class fMain
 
     Private Sub fMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Dim screensize As String = "246, 275"
-
         ' CreateDirectory does nothing if the folder already exists. The file is written only when
         ' it is missing, so an existing file keeps its contents.
         My.Computer.FileSystem.CreateDirectory("C:\Alrotro")

@@ -52,8 +52,8 @@ Public Class fsettings
     ''' offset 80.
     ''' </summary>
     Private Sub fsettings_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
-        x.Text = CStr(MousePosition.X - Me.Left)
-        y.Text = CStr(MousePosition.Y - Me.Top)
+        x.Text = MousePosition.X - Me.Left
+        y.Text = MousePosition.Y - Me.Top
         Me.Cursor = System.Windows.Forms.Cursors.SizeAll
         sys.Enabled = False
     End Sub
@@ -62,8 +62,8 @@ Public Class fsettings
     ''' </summary>
     Private Sub fsettings_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
         If sys.Enabled = False Then
-            Me.Left = CInt(MousePosition.X - CDbl(x.Text))
-            Me.Top = CInt(MousePosition.Y - CDbl(y.Text))
+            Me.Left = MousePosition.X - x.Text
+            Me.Top = MousePosition.Y - y.Text
             Me.Cursor = System.Windows.Forms.Cursors.Arrow
             sys.Enabled = True
         End If
@@ -137,8 +137,8 @@ Public Class fsettings
         Else
             ' Left and top are stored only for a custom position. Otherwise the old values remain.
             My.Settings.position = 3
-            My.Settings.left = Convert.ToInt32(nmleft.Value)
-            My.Settings.top = Convert.ToInt32(nmtop.Value)
+            My.Settings.left = nmleft.Value
+            My.Settings.top = nmtop.Value
         End If
 
         My.Settings.degrees = rbdeg.Checked
