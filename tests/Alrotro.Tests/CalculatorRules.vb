@@ -1,6 +1,6 @@
 Imports ValdeNex
 
-''' <summary>The rules that the calculator's jobs rest on.</summary>
+''' <summary>The rules that the calculator's features rest on.</summary>
 Public Class CalculatorRules
 
     Private Shared ReadOnly Settings As ValdeNex.My.MySettings = ValdeNex.My.MySettings.Default

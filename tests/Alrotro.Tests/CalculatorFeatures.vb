@@ -1,7 +1,7 @@
 Imports ValdeNex
 
-''' <summary>One short test for each job of the calculator, through its own windows.</summary>
-Public Class CalculatorJobs
+''' <summary>One short test for each feature of the calculator, through its own windows.</summary>
+Public Class CalculatorFeatures
 
     Private Shared ReadOnly Settings As ValdeNex.My.MySettings = ValdeNex.My.MySettings.Default
 
