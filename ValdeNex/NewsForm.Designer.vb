@@ -27,7 +27,7 @@ Partial Class NewsForm
         Me.bhelp = New System.Windows.Forms.Button()
         Me.bsave = New System.Windows.Forms.Button()
         Me.chkshow = New System.Windows.Forms.CheckBox()
-        Me.TestButton = New System.Windows.Forms.Button()
+        Me.DragButton = New System.Windows.Forms.Button()
         Me.OffsetXBox = New System.Windows.Forms.TextBox()
         Me.OffsetYBox = New System.Windows.Forms.TextBox()
         Me.ltopic = New System.Windows.Forms.Label()
@@ -85,15 +85,15 @@ Partial Class NewsForm
         Me.chkshow.Text = "Show this note, when calculator starts..."
         Me.chkshow.UseVisualStyleBackColor = False
         '
-        'TestButton
+        'DragButton
         '
-        Me.TestButton.Location = New System.Drawing.Point(243, 419)
-        Me.TestButton.Name = "TestButton"
-        Me.TestButton.Size = New System.Drawing.Size(30, 23)
-        Me.TestButton.TabIndex = 177
-        Me.TestButton.Text = "test"
-        Me.TestButton.UseVisualStyleBackColor = True
-        Me.TestButton.Visible = False
+        Me.DragButton.Location = New System.Drawing.Point(243, 419)
+        Me.DragButton.Name = "DragButton"
+        Me.DragButton.Size = New System.Drawing.Size(30, 23)
+        Me.DragButton.TabIndex = 177
+        Me.DragButton.Text = "test"
+        Me.DragButton.UseVisualStyleBackColor = True
+        Me.DragButton.Visible = False
         '
         'OffsetXBox
         '
@@ -194,7 +194,7 @@ Partial Class NewsForm
         Me.ContextMenuStrip = Me.RightClickMenu
         Me.ControlBox = False
         Me.Controls.Add(Me.OffsetXBox)
-        Me.Controls.Add(Me.TestButton)
+        Me.Controls.Add(Me.DragButton)
         Me.Controls.Add(Me.bhelp)
         Me.Controls.Add(Me.OffsetYBox)
         Me.Controls.Add(Me.bsave)
@@ -217,7 +217,7 @@ Partial Class NewsForm
     Friend WithEvents bhelp As System.Windows.Forms.Button
     Friend WithEvents bsave As System.Windows.Forms.Button
     Friend WithEvents chkshow As System.Windows.Forms.CheckBox
-    Friend WithEvents TestButton As System.Windows.Forms.Button
+    Friend WithEvents DragButton As System.Windows.Forms.Button
     Friend WithEvents OffsetXBox As System.Windows.Forms.TextBox
     Friend WithEvents OffsetYBox As System.Windows.Forms.TextBox
     Friend WithEvents ltopic As System.Windows.Forms.Label

@@ -21,18 +21,18 @@ Public Class NewsForm
         OffsetYBox.Text = Control.MousePosition.Y - Me.Top
 
         Me.Cursor = Cursors.SizeAll
-        TestButton.Enabled = False
+        DragButton.Enabled = False
     End Sub
 
     Private Sub NewsForm_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
-        ' TestButton's Enabled flag marks a drag in progress; only a press on the form or panel
+        ' DragButton's Enabled flag marks a drag in progress; only a press on the form or panel
         ' clears it, so a stray release moves nothing.
-        If TestButton.Enabled = False Then
+        If DragButton.Enabled = False Then
             Me.Left = Control.MousePosition.X - OffsetXBox.Text
             Me.Top = Control.MousePosition.Y - OffsetYBox.Text
 
             Me.Cursor = Cursors.Arrow
-            TestButton.Enabled = True
+            DragButton.Enabled = True
         End If
     End Sub
 
@@ -91,15 +91,15 @@ Public Class NewsForm
         OffsetXBox.Text = Control.MousePosition.X - Me.Left
         OffsetYBox.Text = Control.MousePosition.Y - Me.Top
         Me.Cursor = Cursors.SizeAll
-        TestButton.Enabled = False
+        DragButton.Enabled = False
     End Sub
 
     Private Sub Panel1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel1.MouseUp
-        If TestButton.Enabled = False Then
+        If DragButton.Enabled = False Then
             Me.Left = Control.MousePosition.X - OffsetXBox.Text
             Me.Top = Control.MousePosition.Y - OffsetYBox.Text
             Me.Cursor = Cursors.Arrow
-            TestButton.Enabled = True
+            DragButton.Enabled = True
         End If
     End Sub
 End Class

@@ -40,7 +40,7 @@ Partial Class fAbout
         Me.picon = New System.Windows.Forms.PictureBox
         Me.Label10 = New System.Windows.Forms.Label
         Me.Label11 = New System.Windows.Forms.Label
-        Me.TestButton = New System.Windows.Forms.Button
+        Me.DragButton = New System.Windows.Forms.Button
         Me.y = New System.Windows.Forms.TextBox
         Me.x = New System.Windows.Forms.TextBox
         Me.Label1 = New System.Windows.Forms.Label
@@ -220,15 +220,15 @@ Partial Class fAbout
         Me.Label11.TabIndex = 207
         Me.Label11.Text = "Calculator"
         '
-        'TestButton
+        'DragButton
         '
-        Me.TestButton.Location = New System.Drawing.Point(352, 7)
-        Me.TestButton.Name = "TestButton"
-        Me.TestButton.Size = New System.Drawing.Size(30, 23)
-        Me.TestButton.TabIndex = 205
-        Me.TestButton.Text = "test"
-        Me.TestButton.UseVisualStyleBackColor = True
-        Me.TestButton.Visible = False
+        Me.DragButton.Location = New System.Drawing.Point(352, 7)
+        Me.DragButton.Name = "DragButton"
+        Me.DragButton.Size = New System.Drawing.Size(30, 23)
+        Me.DragButton.TabIndex = 205
+        Me.DragButton.Text = "test"
+        Me.DragButton.UseVisualStyleBackColor = True
+        Me.DragButton.Visible = False
         '
         'y
         '
@@ -309,7 +309,7 @@ Partial Class fAbout
         Me.Controls.Add(Me.picon)
         Me.Controls.Add(Me.Label10)
         Me.Controls.Add(Me.Label11)
-        Me.Controls.Add(Me.TestButton)
+        Me.Controls.Add(Me.DragButton)
         Me.Controls.Add(Me.y)
         Me.Controls.Add(Me.x)
         Me.Controls.Add(Me.Label1)
@@ -343,7 +343,7 @@ Partial Class fAbout
     Friend WithEvents picon As System.Windows.Forms.PictureBox
     Friend WithEvents Label10 As System.Windows.Forms.Label
     Friend WithEvents Label11 As System.Windows.Forms.Label
-    Friend WithEvents TestButton As System.Windows.Forms.Button
+    Friend WithEvents DragButton As System.Windows.Forms.Button
     Friend WithEvents y As System.Windows.Forms.TextBox
     Friend WithEvents x As System.Windows.Forms.TextBox
     Friend WithEvents Label1 As System.Windows.Forms.Label

@@ -73,7 +73,7 @@ Public Class fAbout
     End Sub
 
     ''' <summary>
-    ''' The hidden x and y boxes hold the cursor offset from the form's corner. TestButton.Enabled =
+    ''' The hidden x and y boxes hold the cursor offset from the form's corner. DragButton.Enabled =
     ''' False marks a drag in progress.
     ''' </summary>
     Private Sub fAbout_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
@@ -82,16 +82,16 @@ Public Class fAbout
         y.Text = MousePosition.Y - Me.Top
 
         Cursor = Cursors.SizeAll
-        TestButton.Enabled = False
+        DragButton.Enabled = False
     End Sub
 
     Private Sub fAbout_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
         ' The form moves only on release, and only if a MouseDown on the form began the drag.
-        If TestButton.Enabled = False Then
+        If DragButton.Enabled = False Then
             Me.Left = MousePosition.X - x.Text
             Me.Top = MousePosition.Y - y.Text
             Cursor = Cursors.Arrow
-            TestButton.Enabled = True
+            DragButton.Enabled = True
         End If
     End Sub
 

@@ -79,7 +79,7 @@ Partial Class fMain
         Me.bfst = New System.Windows.Forms.Button()
         Me.bstart = New System.Windows.Forms.Button()
         Me.NewButton = New System.Windows.Forms.Button()
-        Me.SystemButton = New System.Windows.Forms.Button()
+        Me.DragButton = New System.Windows.Forms.Button()
         Me.AddXButton = New System.Windows.Forms.Button()
         Me.bminx = New System.Windows.Forms.Button()
         Me.MultiplyXButton = New System.Windows.Forms.Button()
@@ -716,15 +716,15 @@ Partial Class fMain
         Me.NewButton.UseVisualStyleBackColor = True
         Me.NewButton.Visible = False
         '
-        'SystemButton
+        'DragButton
         '
-        Me.SystemButton.Location = New System.Drawing.Point(372, 190)
-        Me.SystemButton.Name = "SystemButton"
-        Me.SystemButton.Size = New System.Drawing.Size(28, 20)
-        Me.SystemButton.TabIndex = 50
-        Me.SystemButton.Text = "SystemButton"
-        Me.SystemButton.UseVisualStyleBackColor = True
-        Me.SystemButton.Visible = False
+        Me.DragButton.Location = New System.Drawing.Point(372, 190)
+        Me.DragButton.Name = "DragButton"
+        Me.DragButton.Size = New System.Drawing.Size(28, 20)
+        Me.DragButton.TabIndex = 50
+        Me.DragButton.Text = "DragButton"
+        Me.DragButton.UseVisualStyleBackColor = True
+        Me.DragButton.Visible = False
         '
         'AddXButton
         '
@@ -1292,7 +1292,7 @@ Partial Class fMain
         Me.Controls.Add(Me.bfst)
         Me.Controls.Add(Me.bstart)
         Me.Controls.Add(Me.NewButton)
-        Me.Controls.Add(Me.SystemButton)
+        Me.Controls.Add(Me.DragButton)
         Me.Controls.Add(Me.AddXButton)
         Me.Controls.Add(Me.bminx)
         Me.Controls.Add(Me.MultiplyXButton)
@@ -1386,7 +1386,7 @@ Partial Class fMain
     Friend WithEvents ClearAllButton As System.Windows.Forms.Button
     Friend WithEvents DecimalButton As System.Windows.Forms.Button
     Friend WithEvents bsize As System.Windows.Forms.Button
-    Friend WithEvents SystemButton As System.Windows.Forms.Button
+    Friend WithEvents DragButton As System.Windows.Forms.Button
     Friend WithEvents YTextBox As System.Windows.Forms.TextBox
     Friend WithEvents XTextBox As System.Windows.Forms.TextBox
     Friend WithEvents AddXButton As System.Windows.Forms.Button

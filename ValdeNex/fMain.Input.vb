@@ -216,18 +216,18 @@ Partial Public Class fMain
         Me.ShowInTaskbar = True
     End Sub
     ''' <summary>
-    ''' Stores the cursor's offset from the window's top-left corner as text. SystemButton.Enabled =
+    ''' Stores the cursor's offset from the window's top-left corner as text. DragButton.Enabled =
     ''' False marks a drag as in progress until MouseUp.
     ''' </summary>
     Private Sub fMain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         XTextBox.Text = Control.MousePosition.X - Me.Left
         YTextBox.Text = Control.MousePosition.Y - Me.Top
         Me.Cursor = Cursors.SizeAll
-        SystemButton.Enabled = False
+        DragButton.Enabled = False
     End Sub
 
     Private Sub fMain_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
-        If SystemButton.Enabled = False Then
+        If DragButton.Enabled = False Then
             ' The stored text offsets are converted back to numbers. Example: cursor at X 500 with
             ' Left 420 stores 80. Releasing at X 700 sets Left to 620. The window moves once, on
             ' release, and not while dragging.
@@ -237,7 +237,7 @@ Partial Public Class fMain
             Fkeys.Top = Me.Top + Me.Height
             Fkeys.Left = Me.Left
             Me.Cursor = Cursors.Arrow
-            SystemButton.Enabled = True
+            DragButton.Enabled = True
             ' The new position is saved only in position mode 2. Mode 1 recentres on the next
             ' start anyway.
             If My.Settings.position = 2 Then
@@ -441,16 +441,16 @@ Partial Public Class fMain
         XTextBox.Text = Control.MousePosition.X - Me.Left
         YTextBox.Text = Control.MousePosition.Y - Me.Top
         Me.Cursor = Cursors.SizeAll
-        SystemButton.Enabled = False
+        DragButton.Enabled = False
     End Sub
 
     Private Sub ltopic_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ltopic.MouseUp
-        If SystemButton.Enabled = False Then
+        If DragButton.Enabled = False Then
             Me.Left = Control.MousePosition.X - XTextBox.Text
             Me.Top = Control.MousePosition.Y - YTextBox.Text
 
             Me.Cursor = Cursors.Arrow
-            SystemButton.Enabled = True
+            DragButton.Enabled = True
         End If
     End Sub
 

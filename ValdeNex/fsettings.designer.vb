@@ -26,7 +26,7 @@ Partial Class fsettings
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(fsettings))
         Me.bclose = New System.Windows.Forms.Button()
         Me.ltopic = New System.Windows.Forms.Label()
-        Me.sys = New System.Windows.Forms.Button()
+        Me.DragButton = New System.Windows.Forms.Button()
         Me.x = New System.Windows.Forms.TextBox()
         Me.y = New System.Windows.Forms.TextBox()
         Me.TabControl1 = New System.Windows.Forms.TabControl()
@@ -125,15 +125,15 @@ Partial Class fsettings
         Me.ltopic.TabIndex = 132
         Me.ltopic.Text = "Settings Panel"
         '
-        'sys
+        'DragButton
         '
-        Me.sys.Location = New System.Drawing.Point(230, 5)
-        Me.sys.Name = "sys"
-        Me.sys.Size = New System.Drawing.Size(30, 23)
-        Me.sys.TabIndex = 164
-        Me.sys.Text = "test"
-        Me.sys.UseVisualStyleBackColor = True
-        Me.sys.Visible = False
+        Me.DragButton.Location = New System.Drawing.Point(230, 5)
+        Me.DragButton.Name = "DragButton"
+        Me.DragButton.Size = New System.Drawing.Size(30, 23)
+        Me.DragButton.TabIndex = 164
+        Me.DragButton.Text = "test"
+        Me.DragButton.UseVisualStyleBackColor = True
+        Me.DragButton.Visible = False
         '
         'x
         '
@@ -762,7 +762,7 @@ Partial Class fsettings
         Me.Controls.Add(Me.bcan)
         Me.Controls.Add(Me.bsave)
         Me.Controls.Add(Me.TabControl1)
-        Me.Controls.Add(Me.sys)
+        Me.Controls.Add(Me.DragButton)
         Me.Controls.Add(Me.x)
         Me.Controls.Add(Me.y)
         Me.Controls.Add(Me.bclose)
@@ -804,7 +804,7 @@ Partial Class fsettings
     End Sub
     Friend WithEvents bclose As System.Windows.Forms.Button
     Friend WithEvents ltopic As System.Windows.Forms.Label
-    Friend WithEvents sys As System.Windows.Forms.Button
+    Friend WithEvents DragButton As System.Windows.Forms.Button
     Friend WithEvents x As System.Windows.Forms.TextBox
     Friend WithEvents y As System.Windows.Forms.TextBox
     Friend WithEvents TabControl1 As System.Windows.Forms.TabControl

@@ -48,24 +48,24 @@ Public Class fsettings
     End Sub
     ''' <summary>
     ''' The borderless form is dragged by hand. The hidden x and y boxes hold the grab offset, and a
-    ''' disabled sys marks a drag in progress. Example: press at screen X 500 with Left 420 gives
-    ''' offset 80.
+    ''' disabled DragButton marks a drag in progress. Example: press at screen X 500 with Left 420
+    ''' gives offset 80.
     ''' </summary>
     Private Sub fsettings_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         x.Text = MousePosition.X - Me.Left
         y.Text = MousePosition.Y - Me.Top
         Me.Cursor = System.Windows.Forms.Cursors.SizeAll
-        sys.Enabled = False
+        DragButton.Enabled = False
     End Sub
     ''' <summary>
     ''' The form moves only on release. With offset 80, releasing at X 600 sets Left to 520.
     ''' </summary>
     Private Sub fsettings_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
-        If sys.Enabled = False Then
+        If DragButton.Enabled = False Then
             Me.Left = MousePosition.X - x.Text
             Me.Top = MousePosition.Y - y.Text
             Me.Cursor = System.Windows.Forms.Cursors.Arrow
-            sys.Enabled = True
+            DragButton.Enabled = True
         End If
     End Sub
 
