@@ -1,7 +1,8 @@
 Public Class fAbout
 
     ''' <summary>
-    ''' The OK button, bok, is both AcceptButton and CancelButton, so Enter and Esc also close the form.
+    ''' The OK button, bok, is both AcceptButton and CancelButton, so Enter and Esc also close the
+    ''' form.
     ''' </summary>
     Private Sub bok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bok.Click
         Me.Close()
